@@ -103,6 +103,10 @@ Partial Public Class ClsDMSFile
             Throw ex
         End Try
     End Function
+    ' Create the record's folder
+    Private Sub wp_CreateDirectory()
+        System.IO.Directory.CreateDirectory(ws_FolderPath)
+    End Sub
     'Copy a file 
     Private Sub wp_CopyFlie()
         Try

@@ -67,13 +67,17 @@ Public Class clsDataStore
                 conInsertStmt = Nothing
             End Try
         End Function
-        Public Shared Function UpdateStatement(ByVal sqlQuery As String) As Integer
+        ''' <summary>
+        ''' ParameterValues are bound in order to the ? placeholders of sqlQuery.
+        ''' </summary>
+        Public Shared Function UpdateStatement(ByVal sqlQuery As String, ByVal ParamArray ParameterValues() As Object) As Integer
             Dim conUpdateStmt As DbConnection = wf_DBProvider.CreateConnection
             Dim cmdUpdateStmt As DbCommand = wf_DBProvider.CreateCommand
             Try
                 conUpdateStmt.ConnectionString = wf_connection()
                 conUpdateStmt.Open()
                 cmdUpdateStmt.CommandText = sqlQuery
+                wp_AddParameters(cmdUpdateStmt, ParameterValues)
                 cmdUpdateStmt.Connection = conUpdateStmt
                 ' Returns the rows-affected count from ExecuteNonQuery; statements other than
                 ' INSERT, UPDATE or DELETE give -1.
@@ -222,13 +226,14 @@ Public Class clsDataStore
         ''' Returns ExecuteScalar's raw Object: Nothing when the query yields no rows and
         ''' DBNull.Value when the first column is null, so callers test for both before converting.
         ''' </summary>
-        Public Shared Function GetSingleValue(ByVal sqlQuery As String) As Object
+        Public Shared Function GetSingleValue(ByVal sqlQuery As String, ByVal ParamArray ParameterValues() As Object) As Object
             Dim conGetSigleValue As DbConnection = wf_DBProvider.CreateConnection
             Dim cmdGetSigleValue As DbCommand = wf_DBProvider.CreateCommand
             Try
                 conGetSigleValue.ConnectionString = wf_connection()
                 conGetSigleValue.Open()
                 cmdGetSigleValue.CommandText = sqlQuery
+                wp_AddParameters(cmdGetSigleValue, ParameterValues)
                 cmdGetSigleValue.Connection = conGetSigleValue
                 Return cmdGetSigleValue.ExecuteScalar
             Catch ex As Exception
@@ -240,6 +245,17 @@ Public Class clsDataStore
                 conGetSigleValue = Nothing
             End Try
         End Function
+
+        ''' <summary>
+        ''' Adds one positional parameter to the command for each value, in order.
+        ''' </summary>
+        Private Shared Sub wp_AddParameters(ByVal cmdStatement As DbCommand, ByVal ParameterValues() As Object)
+            For Each lo_Value As Object In ParameterValues
+                Dim colparameter As DbParameter = cmdStatement.CreateParameter
+                colparameter.Value = lo_Value
+                cmdStatement.Parameters.Add(colparameter)
+            Next
+        End Sub
 
         '*******************************************************
         'Class Name : Transaction

@@ -54,6 +54,7 @@ Module BasCommon
     Public Sub main()
 
         frmWelcomeSplash.Show()
+        Application.Run()
 
     End Sub
 
