@@ -238,8 +238,8 @@ Public Class frmBrowseCategory
                 lblCat5.Visible = False
             End If
             If ll_ImgCounter + 5 <= ll_TotalRows Then
-                picCatImage5.Visible = True
-                picCatImage5.Image = My.Resources.No_Image1
+                picCatImage6.Visible = True
+                picCatImage6.Image = My.Resources.No_Image1
                 wp_RetrieveImage6()
             Else
                 picCatImage6.Visible = False

@@ -213,9 +213,9 @@ Public Class frmControlPanel
         Dim lc_DirBup As String
         Try
             If Directory.Exists(txtBackupPath.Text) Then
-                wp_CreateDirectory(txtBackupPath.Text)
+                wp_CreateDirectory(txtBackupPath.Text & "\BkTemp")
                 wp_MkNotePadFile()
-                wp_DeleteDirectory(txtBackupPath.Text)
+                wp_DeleteDirectory(txtBackupPath.Text & "\BkTemp")
                 lc_IsExsists = True
                 lc_DirBup = " Backup Path ...  OK " & vbCrLf
             Else

@@ -115,7 +115,7 @@ Public Class frmDisplayScreenSaver
                 If ws_FilePath <> "" Then
                     ' wl_Count is the row to show next and wraps after the last row. With three
                     ' names it goes 0, 1, 2, 0.
-                    picScreenSaver.Image = Image.FromFile(ws_FilePath + "\" + CType(odt_ScreenSaver.Rows(wl_Count).Item(0), String))
+                    picScreenSaver.Image = Image.FromFile((ws_FilePath + "\" + CType(odt_ScreenSaver.Rows(wl_Count).Item(0), String)).Replace("\"c, IO.Path.DirectorySeparatorChar))
                     If odt_ScreenSaver.Rows.Count - 1 = wl_Count Then
                         wl_Count = 0
                     Else

@@ -280,34 +280,34 @@ Public Class frmMain
             objZip = New ZipHelper
             fileName = BupOF.FileName
             'Unzip
-            wp_CreateDirectory("C:\Temp\Xplore")
+            wp_CreateDirectory(gs_RestorePath)
 
-            objZip.ExtractFilesFromZip(fileName, "C:\Temp\Xplore", "")
+            objZip.ExtractFilesFromZip(fileName, gs_RestorePath, "")
 
             ' The database is copied first. If the archive holds no Xplore.mdb, File.Copy throws
             ' before any existing document folder is deleted.
-            IO.File.Copy("C:\Temp\Xplore\Xplore.mdb", ws_ApplicationPath & "\db\Xplore.mdb", True)
+            IO.File.Copy(gs_RestorePath & "\Xplore.mdb", ws_ApplicationPath & "\DB\Xplore.mdb", True)
 
             ' The whole document store is replaced. Only the Category, Product, ScreenSaver and
             ' Branding folders are copied back, so any other folder in the archive is dropped.
             IO.Directory.Delete(ws_ApplicationPath & "\Xplore_DMS", True)
             IO.Directory.CreateDirectory(ws_ApplicationPath & "\Xplore_DMS")
 
-            If IO.Directory.Exists("C:\Temp\Xplore\Category") = True Then
-                My.Computer.FileSystem.CopyDirectory("C:\Temp\Xplore\Category", ws_ApplicationPath & "\Xplore_DMS\Category", True)
+            If IO.Directory.Exists(gs_RestorePath & "\Category") = True Then
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Category", ws_ApplicationPath & "\Xplore_DMS\Category", True)
             End If
 
-            If IO.Directory.Exists("C:\Temp\Xplore\Product") = True Then
-                My.Computer.FileSystem.CopyDirectory("C:\Temp\Xplore\Product", ws_ApplicationPath & "\Xplore_DMS\Product", True)
+            If IO.Directory.Exists(gs_RestorePath & "\Product") = True Then
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Product", ws_ApplicationPath & "\Xplore_DMS\Product", True)
             End If
-            If IO.Directory.Exists("C:\Temp\Xplore\ScreenSaver") = True Then
-                My.Computer.FileSystem.CopyDirectory("C:\Temp\Xplore\ScreenSaver", ws_ApplicationPath & "\Xplore_DMS\ScreenSaver", True)
+            If IO.Directory.Exists(gs_RestorePath & "\ScreenSaver") = True Then
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\ScreenSaver", ws_ApplicationPath & "\Xplore_DMS\ScreenSaver", True)
             End If
-            If IO.Directory.Exists("C:\Temp\Xplore\Branding") = True Then
-                My.Computer.FileSystem.CopyDirectory("C:\Temp\Xplore\Branding", ws_ApplicationPath & "\Xplore_DMS\Branding", True)
+            If IO.Directory.Exists(gs_RestorePath & "\Branding") = True Then
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Branding", ws_ApplicationPath & "\Xplore_DMS\Branding", True)
             End If
             ' The fixed extraction folder is removed only after every copy succeeds.
-            IO.Directory.Delete("C:\Temp\Xplore", True)
+            IO.Directory.Delete(gs_RestorePath, True)
 
             ' Blanks the stored session ID of every user, so each has to log in again against the
             ' restored data.
@@ -413,7 +413,7 @@ Public Class frmMain
 
             Try
 
-                If IO.Directory.Exists("C:\Temp\Xplore_DMS") Then IO.Directory.Delete("C:\Temp\Xplore_DMS", True)
+                If IO.Directory.Exists(IO.Path.GetTempPath() & "Xplore_DMS") Then IO.Directory.Delete(IO.Path.GetTempPath() & "Xplore_DMS", True)
             Catch ex As Exception
                 ' Error 57 is ignored here; any other failure to remove the temp folder is
                 ' reported, and exit continues either way.

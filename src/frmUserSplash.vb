@@ -109,7 +109,7 @@ Public Class frmUserSplash
                     Me.BackgroundImage = My.Resources.User_Splash
                 Else
                     ' Image.FromFile keeps the file locked while the image is in use.
-                    Me.BackgroundImage = System.Drawing.Image.FromFile(lspPath)
+                    Me.BackgroundImage = System.Drawing.Image.FromFile(lspPath.Replace("\"c, IO.Path.DirectorySeparatorChar))
                 End If
 
             End If

@@ -1,0 +1,168 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test on its own STA thread against a fresh application folder: DB\Xplore.mdb made from
+''' the schema script, and an empty Xplore_DMS.
+''' </summary>
+Friend Module TestApp
+
+    Public Sub Run(ByVal body As Action)
+        Dim lo_Failure As Exception = Nothing
+        Dim lo_Thread As New Thread(
+            Sub()
+                Try
+                    Prepare()
+                    body()
+                Catch ex As Exception
+                    lo_Failure = ex
+                Finally
+                    For Each lo_Form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        lo_Form.Dispose()
+                    Next
+                End Try
+            End Sub)
+        lo_Thread.SetApartmentState(ApartmentState.STA)
+        lo_Thread.Start()
+        If Not lo_Thread.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not end")
+        If lo_Failure IsNot Nothing Then Throw New Exception(lo_Failure.Message, lo_Failure)
+    End Sub
+
+    ''' <summary>
+    ''' A new application folder, and the program's globals as a new run has them.
+    ''' </summary>
+    Public Sub Prepare()
+        Dim ls_Folder As String = Path.Combine(Path.GetTempPath(), "xplore-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(ls_Folder, "DB"))
+        Directory.CreateDirectory(Path.Combine(ls_Folder, "Xplore_DMS"))
+        Dim lo_Start As New ProcessStartInfo("sqlite3", """" & Path.Combine(ls_Folder, "DB", "Xplore.mdb") & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True}
+        Using lo_Sqlite As Process = Process.Start(lo_Start)
+            lo_Sqlite.StandardInput.Write(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Xplore.sql")))
+            lo_Sqlite.StandardInput.Close()
+            lo_Sqlite.WaitForExit()
+        End Using
+        ws_ApplicationPath = ls_Folder
+        For Each lo_Field As FieldInfo In GetType(ObjectForm).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            lo_Field.SetValue(Nothing, Nothing)
+        Next
+        ow_Main = Nothing
+        gs_SessionID = ""
+        gl_UserID = 0
+        lg_LicenseType = 0
+        lg_Edition = enumEdition.Corporate
+        og_License = New SpinsoKey.License("", "", "", "", SpinsoKey.License.edbtype.MicrosoftAccess, "")
+    End Sub
+
+    ''' <summary>
+    ''' Lets the forms run until the condition holds; fails after the given seconds.
+    ''' </summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim ld_End As Date = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > ld_End Then Throw New TimeoutException("condition not met")
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button, a menu item or any other control, as the user does.
+    ''' </summary>
+    Public Sub Click(ByVal target As Object)
+        If TypeOf target Is Button Then
+            DirectCast(target, Button).PerformClick()
+        ElseIf TypeOf target Is ToolStripItem Then
+            DirectCast(target, ToolStripItem).PerformClick()
+        Else
+            target.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+        End If
+        Application.DoEvents()
+    End Sub
+
+    Public Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+    End Function
+
+    Public Function Sql(ByVal query As String) As Object
+        Return clsDataStore.Access.GetSingleValue(query)
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers the message boxes and file dialogs that open, in order, and keeps what each box said.
+''' An answer is a button text ("OK", "Yes", "No") for a message box, or a path for a file or folder
+''' dialog; a box with no answer left gets its first button.
+''' </summary>
+Friend Class Answers
+    Implements IDisposable
+
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly wo_Answers As Queue(Of String)
+    Private ReadOnly wo_Seen As New HashSet(Of Form)
+    Private WithEvents wo_Timer As New Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New(ByVal ParamArray answers() As String)
+        wo_Answers = New Queue(Of String)(answers)
+        wo_Timer.Start()
+    End Sub
+
+    Public ReadOnly Property Text As String
+        Get
+            Return String.Join(vbLf, Shown)
+        End Get
+    End Property
+
+    Private Sub wo_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles wo_Timer.Tick
+        For Each lo_Form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not lo_Form.Visible OrElse wo_Seen.Contains(lo_Form) Then Continue For
+            Dim ls_Type As String = lo_Form.GetType().Name
+            If ls_Type = "MessageBoxForm" Then
+                wo_Seen.Add(lo_Form)
+                Shown.Add(lo_Form.Text & ": " & CStr(Field(lo_Form, "msgbox_text")))
+                Dim lo_Buttons = lo_Form.Controls.OfType(Of Button)().ToList()
+                Dim ls_Answer As String = If(wo_Answers.Count > 0, wo_Answers.Dequeue(), "")
+                Dim lo_Button As Button = If(lo_Buttons.FirstOrDefault(Function(b) b.Text = ls_Answer), lo_Buttons.First())
+                lo_Button.PerformClick()
+            ElseIf ls_Type = "DialogForm" Then
+                wo_Seen.Add(lo_Form)
+                Dim lo_Dialog As Object = Field(lo_Form, "owner")
+                Dim ls_Answer As String = wo_Answers.Dequeue()
+                Shown.Add("dialog: " & ls_Answer)
+                If TypeOf lo_Dialog Is FolderBrowserDialog Then
+                    SetField(lo_Dialog, "selectedPath", ls_Answer)
+                    DirectCast(Field(lo_Dialog, "okButton"), Button).PerformClick()
+                Else
+                    DirectCast(Field(lo_Dialog, "fileNameComboBox"), ComboBox).Text = ls_Answer
+                    DirectCast(Field(lo_Dialog, "openSaveButton"), Button).PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+
+    Private Shared Function FindField(ByVal target As Object, ByVal name As String) As FieldInfo
+        Dim lo_Type As Type = target.GetType()
+        Do
+            Dim lo_Field As FieldInfo = lo_Type.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+            If lo_Field IsNot Nothing Then Return lo_Field
+            lo_Type = lo_Type.BaseType
+        Loop
+    End Function
+
+    Private Shared Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return FindField(target, name).GetValue(target)
+    End Function
+
+    Private Shared Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        FindField(target, name).SetValue(target, value)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        wo_Timer.Dispose()
+    End Sub
+
+End Class
