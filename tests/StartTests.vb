@@ -17,7 +17,10 @@ Public Class StartTests
                         End If
                     End Sub
                 lo_Watch.Start()
-                BasCommon.main()
+                Using lo_Answers As New Answers
+                    BasCommon.main()
+                    Assert.Equal("", lo_Answers.Text)
+                End Using
                 Assert.True(lb_SplashSeen)
                 Assert.NotNull(lo_Login)
                 Assert.Equal("Edition (Trial)", lo_Login.lblEdition.Text.Trim())

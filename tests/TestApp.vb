@@ -5,16 +5,35 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a test on its own STA thread against a fresh application folder: DB\Xplore.mdb made from
-''' the schema script, and an empty Xplore_DMS.
+''' Runs each test on one STA thread that lives as long as the test run (Mono sends the quit of
+''' Application.Exit to the first thread that showed a form), against a fresh application folder:
+''' DB\Xplore.mdb made from the schema script, and an empty Xplore_DMS.
 ''' </summary>
 Friend Module TestApp
 
-    Public Sub Run(ByVal body As Action)
-        Dim lo_Failure As Exception = Nothing
+    Private ReadOnly wo_Work As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly wo_UiThread As Thread = StartUiThread()
+
+    Private Function StartUiThread() As Thread
         Dim lo_Thread As New Thread(
             Sub()
+                For Each lo_Work As Action In wo_Work.GetConsumingEnumerable()
+                    lo_Work()
+                Next
+            End Sub) With {.IsBackground = True}
+        lo_Thread.SetApartmentState(ApartmentState.STA)
+        lo_Thread.Start()
+        Return lo_Thread
+    End Function
+
+    Public Sub Run(ByVal body As Action)
+        Dim lo_Failure As Exception = Nothing
+        Dim lo_Done As New ManualResetEventSlim
+        wo_Work.Add(
+            Sub()
                 Try
+                    ' Drains what an earlier test left queued, such as the quit of Application.Exit.
+                    Application.DoEvents()
                     Prepare()
                     body()
                 Catch ex As Exception
@@ -23,11 +42,11 @@ Friend Module TestApp
                     For Each lo_Form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         lo_Form.Dispose()
                     Next
+                    Application.DoEvents()
+                    lo_Done.Set()
                 End Try
             End Sub)
-        lo_Thread.SetApartmentState(ApartmentState.STA)
-        lo_Thread.Start()
-        If Not lo_Thread.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not end")
+        If Not lo_Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not end")
         If lo_Failure IsNot Nothing Then Throw New Exception(lo_Failure.Message, lo_Failure)
     End Sub
 
@@ -45,7 +64,11 @@ Friend Module TestApp
             lo_Sqlite.StandardInput.Close()
             lo_Sqlite.WaitForExit()
         End Using
-        ws_ApplicationPath = ls_Folder
+        Reset(ls_Folder)
+    End Sub
+
+    Public Sub Reset(ByVal folder As String)
+        ws_ApplicationPath = folder
         For Each lo_Field As FieldInfo In GetType(ObjectForm).GetFields(BindingFlags.Public Or BindingFlags.Static)
             lo_Field.SetValue(Nothing, Nothing)
         Next
@@ -102,6 +125,10 @@ Friend Class Answers
     Implements IDisposable
 
     Public ReadOnly Shown As New List(Of String)
+    ''' <summary>
+    ''' Also writes each message to standard output, for a scenario run in a process of its own.
+    ''' </summary>
+    Public Property Echo As Boolean
     Private ReadOnly wo_Answers As Queue(Of String)
     Private ReadOnly wo_Seen As New HashSet(Of Form)
     Private WithEvents wo_Timer As New Windows.Forms.Timer With {.Interval = 50}
@@ -124,6 +151,7 @@ Friend Class Answers
             If ls_Type = "MessageBoxForm" Then
                 wo_Seen.Add(lo_Form)
                 Shown.Add(lo_Form.Text & ": " & CStr(Field(lo_Form, "msgbox_text")))
+                If Echo Then Console.WriteLine(Shown.Last())
                 Dim lo_Buttons = lo_Form.Controls.OfType(Of Button)().ToList()
                 Dim ls_Answer As String = If(wo_Answers.Count > 0, wo_Answers.Dequeue(), "")
                 Dim lo_Button As Button = If(lo_Buttons.FirstOrDefault(Function(b) b.Text = ls_Answer), lo_Buttons.First())
