@@ -106,6 +106,30 @@ Friend Module TestApp
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Acts on the first form of type T that shows, also while another form is modal.
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        Dim lo_Timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler lo_Timer.Tick,
+            Sub()
+                Dim lo_Form As T = OpenForm(Of T)()
+                If lo_Form Is Nothing Then Exit Sub
+                lo_Timer.Dispose()
+                action(lo_Form)
+            End Sub
+        lo_Timer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The program's default form instances (My.Forms), which its own code shows by type name.
+    ''' </summary>
+    Public ReadOnly Property DefaultForms As Xplore.My.MyProject.MyForms
+        Get
+            Return Xplore.My.MyProject.Forms
+        End Get
+    End Property
+
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
     End Function
