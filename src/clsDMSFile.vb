@@ -112,9 +112,9 @@ Partial Public Class ClsDMSFile
         Try
             Dim larr_FileName() As String
             Dim li_UpperBound As Integer
-            ' The file name is the text after the last backslash, e.g. "C:\in\a.pdf" gives
+            ' The file name is the text after the last folder separator, e.g. "C:\in\a.pdf" gives
             ' "a.pdf".
-            larr_FileName = Split(ws_NewFilePath, "\")
+            larr_FileName = Split(ws_NewFilePath.Replace(System.IO.Path.DirectorySeparatorChar, "\"c), "\")
             li_UpperBound = larr_FileName.GetUpperBound(0)
             ' File.Copy does not overwrite, so a same-named file already in the folder throws
             ' IOException.

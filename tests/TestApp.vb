@@ -130,6 +130,51 @@ Friend Module TestApp
         End Get
     End Property
 
+    ''' <summary>
+    ''' Raises a control's event through its protected On... method, as user input does.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Picks a row of a grid as a click on it does.
+    ''' </summary>
+    Public Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(1, row))
+    End Sub
+
+    ''' <summary>
+    ''' The main window, as the administrator reaches it after logging in.
+    ''' </summary>
+    Public Function ShowMain() As frmMain
+        gl_UserID = 1
+        wp_SetMDIEdition(UserType.SystemUser)
+        ow_Main.Show()
+        Return DirectCast(ow_Main, frmMain)
+    End Function
+
+    ''' <summary>
+    ''' A small picture file outside the application folder, as a user picks one.
+    ''' </summary>
+    Public Function NewPicture(ByVal name As String) As String
+        Dim ls_Path As String = Path.Combine(ws_ApplicationPath & "-pictures", name)
+        Directory.CreateDirectory(Path.GetDirectoryName(ls_Path))
+        Using lo_Bitmap As New Bitmap(4, 4)
+            lo_Bitmap.Save(ls_Path, Imaging.ImageFormat.Png)
+        End Using
+        Return ls_Path
+    End Function
+
+    ''' <summary>
+    ''' The file that a path joined with backslashes names on this system.
+    ''' </summary>
+    Public Function LocalPath(ByVal joined As String) As String
+        Return joined.Replace("\"c, Path.DirectorySeparatorChar)
+    End Function
+
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
     End Function

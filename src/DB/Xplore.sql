@@ -22,9 +22,9 @@ CREATE TABLE Product (
     ProSpPrice DOUBLE,
     CatID INTEGER,
     ProOutOfStock BOOLEAN,
-    ProImage1 TEXT,
-    ProImage2 TEXT,
-    ProImage3 TEXT,
+    ProImage1 TEXT DEFAULT '',
+    ProImage2 TEXT DEFAULT '',
+    ProImage3 TEXT DEFAULT '',
     ProIsActive BOOLEAN DEFAULT 1
 );
 CREATE TABLE ScreenSaver (
