@@ -13,6 +13,7 @@ Friend Module TestApp
 
     Private ReadOnly wo_Work As New Concurrent.BlockingCollection(Of Action)
     Private ReadOnly wo_UiThread As Thread = StartUiThread()
+    Private wo_Failure As Exception
 
     Private Function StartUiThread() As Thread
         Dim lo_Thread As New Thread(
@@ -35,7 +36,11 @@ Friend Module TestApp
                     ' Drains what an earlier test left queued, such as the quit of Application.Exit.
                     Application.DoEvents()
                     Prepare()
-                    body()
+                    wo_Failure = Nothing
+                    Using New WindowManager
+                        body()
+                    End Using
+                    If wo_Failure IsNot Nothing Then Throw wo_Failure
                 Catch ex As Exception
                     lo_Failure = ex
                 Finally
@@ -116,7 +121,13 @@ Friend Module TestApp
                 Dim lo_Form As T = OpenForm(Of T)()
                 If lo_Form Is Nothing Then Exit Sub
                 lo_Timer.Dispose()
-                action(lo_Form)
+                Try
+                    action(lo_Form)
+                Catch ex As Exception
+                    ' Kept for Run to report, and the form closed so that a modal caller goes on.
+                    wo_Failure = ex
+                    lo_Form.Close()
+                End Try
             End Sub
         lo_Timer.Start()
     End Sub
@@ -159,10 +170,10 @@ Friend Module TestApp
     ''' <summary>
     ''' A small picture file outside the application folder, as a user picks one.
     ''' </summary>
-    Public Function NewPicture(ByVal name As String) As String
+    Public Function NewPicture(ByVal name As String, Optional ByVal size As Integer = 4) As String
         Dim ls_Path As String = Path.Combine(ws_ApplicationPath & "-pictures", name)
         Directory.CreateDirectory(Path.GetDirectoryName(ls_Path))
-        Using lo_Bitmap As New Bitmap(4, 4)
+        Using lo_Bitmap As New Bitmap(size, size)
             lo_Bitmap.Save(ls_Path, Imaging.ImageFormat.Png)
         End Using
         Return ls_Path
@@ -256,6 +267,36 @@ Friend Class Answers
 
     Private Shared Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
         FindField(target, name).SetValue(target, value)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        wo_Timer.Dispose()
+    End Sub
+
+End Class
+
+''' <summary>
+''' Activates each window that comes up, as the desktop's window manager does; Xvfb has none, so
+''' without it a form's Activated event would not run.
+''' </summary>
+Friend Class WindowManager
+    Implements IDisposable
+
+    Private ReadOnly wo_Shown As New HashSet(Of Form)
+    Private WithEvents wo_Timer As New Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New()
+        wo_Timer.Start()
+    End Sub
+
+    Private Sub wo_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles wo_Timer.Tick
+        Dim lo_Visible = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not f.IsMdiChild).ToList()
+        For Each lo_Form As Form In lo_Visible.Where(Function(f) Not wo_Shown.Contains(f)).ToList()
+            ' Called directly: Raise's DoEvents would take the quit that Application.Exit posts.
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lo_Form, {EventArgs.Empty})
+        Next
+        wo_Shown.Clear()
+        wo_Shown.UnionWith(lo_Visible)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
