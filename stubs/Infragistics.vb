@@ -223,6 +223,7 @@ Namespace Global.Infragistics.Win
             Public Event SelectedTabChanged(ByVal sender As Object, ByVal e As SelectedTabChangedEventArgs)
 
             Public Sub New()
+                SetStyle(ControlStyles.SupportsTransparentBackColor, True)
                 Tabs = New UltraTabsCollection(Me)
             End Sub
 
