@@ -79,6 +79,8 @@ Friend Module TestApp
         Next
         ow_Main = Nothing
         gs_SessionID = ""
+        BackupPath = ""
+        Currency = ""
         gl_UserID = 0
         lg_LicenseType = 0
         lg_Edition = enumEdition.Corporate
