@@ -14,6 +14,11 @@ Public Class frmBrowseCategory
     ''' </summary>
     Dim ll_TotalRows As Long = 0
     ''' <summary>
+    ''' Set once wp_Exit has begun: the Application.Exit it calls closes this form again, and Mono's
+    ''' Application.Exit, unlike .NET's, does not ignore that second call.
+    ''' </summary>
+    Dim wb_Exiting As Boolean = False
+    ''' <summary>
     ''' Runs on every activation, including return from the product form or a message box. A user ID
     ''' of -1 skips the check.
     ''' </summary>
@@ -50,6 +55,8 @@ Public Class frmBrowseCategory
         Dim li_ExitNo As New Random
 
         Try
+            If wb_Exiting Then Exit Sub
+            wb_Exiting = True
             Me.Cursor = Cursors.WaitCursor
             wp_DeletesessionID()
             If lg_LicenseType = LicenseTypeValues.Trial Or lg_LicenseType = LicenseTypeValues.Demo Then

@@ -226,7 +226,6 @@ Partial Class frmMain
         Me.tsmiUsrInterf.Name = "tsmiUsrInterf"
         Me.tsmiUsrInterf.Size = New System.Drawing.Size(156, 28)
         Me.tsmiUsrInterf.Text = "View User Interface"
-        Me.tsmiUsrInterf.Visible = False
         '
         'tsmExit
         '

@@ -89,7 +89,7 @@ Public Class frmMain
     Private Sub tsmExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmExit.Click
         Try
             ' Raises FormClosed on this form, which runs wp_Exit.
-            Application.Exit()
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

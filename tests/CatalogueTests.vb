@@ -91,4 +91,25 @@ Public Class CatalogueTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Catalogue_ExitClearsSessionAndCloses()
+        TestApp.Run(
+            Sub()
+                Dim lo_Form As frmBrowseCategory = ShowCatalogue()
+                gl_UserID = 1
+                gs_SessionID = "mine"
+                wp_UpdatesessionID()
+                Using lo_Answers As New Answers("OK", "OK")
+                    Click(lo_Form.picExit)
+                    Click(lo_Form.tsmiExit)
+                    ' The exit page: Mono 6.8 reports that it cannot hand the address on. Closing that
+                    ' box may activate the catalogue again, whose session check then finds the
+                    ' session cleared.
+                    Assert.Equal("Xplore: Cannot find the specified file", lo_Answers.Shown.First())
+                End Using
+                Assert.Equal("", Sql("SELECT usrSessionID FROM [User] WHERE usrID = 1"))
+                Assert.Null(OpenForm(Of frmBrowseCategory)())
+            End Sub)
+    End Sub
+
 End Class
