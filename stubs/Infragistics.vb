@@ -214,7 +214,7 @@ Namespace Global.Infragistics.Win
             Implements ISupportInitialize
 
             Private Const HeaderWidth As Integer = 80
-            Private Const HeaderHeight As Integer = 24
+            Private Const HeaderHeight As Integer = 30
             Private ReadOnly wo_Headers As New Dictionary(Of UltraTab, Button)
             Private wo_SelectedTab As UltraTab
             Private wo_Appearance As Appearance
