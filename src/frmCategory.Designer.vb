@@ -207,7 +207,7 @@ Partial Class frmCategory
         DataGridViewCellStyle6.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(233, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(233, Byte), Integer))
         DataGridViewCellStyle6.SelectionForeColor = System.Drawing.Color.Black
         Me.grdCategory.RowsDefaultCellStyle = DataGridViewCellStyle6
-        Me.grdCategory.RowTemplate.Height = 18
+        Me.grdCategory.RowTemplate.Height = 22
         Me.grdCategory.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdCategory.Size = New System.Drawing.Size(997, 200)
         Me.grdCategory.TabIndex = 0

@@ -226,7 +226,7 @@ Partial Class frmProduct
         DataGridViewCellStyle11.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(233, Byte), Integer), CType(CType(233, Byte), Integer), CType(CType(233, Byte), Integer))
         DataGridViewCellStyle11.SelectionForeColor = System.Drawing.Color.Black
         Me.grdProduct.RowsDefaultCellStyle = DataGridViewCellStyle11
-        Me.grdProduct.RowTemplate.Height = 18
+        Me.grdProduct.RowTemplate.Height = 22
         Me.grdProduct.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdProduct.Size = New System.Drawing.Size(800, 183)
         Me.grdProduct.TabIndex = 63
