@@ -89,4 +89,29 @@ Public Class ControlPanelTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Branding_BehindLicenceCheckPicksPictureForSplashAndRemovesIt()
+        TestApp.Run(
+            Sub()
+                lg_LicenseType = 2
+                Dim lo_Form As frmControlPanel = OpenControlPanel()
+                Dim ls_Stored As String = LocalPath(ws_ApplicationPath & "\Xplore_DMS\Branding\4\brand.png")
+                Using New Answers(NewPicture("brand.png", 6))
+                    Click(lo_Form.btnBrandSave)
+                End Using
+                Assert.Equal("brand.png", Sql("SELECT sscText1 FROM SystemSettingsChild WHERE sspID = 4"))
+                Assert.True(File.Exists(ls_Stored))
+                Dim lo_Splash As New frmUserSplash
+                Using lo_Answers As New Answers
+                    lo_Splash.wp_Fill()
+                    Assert.Empty(lo_Answers.Shown)
+                End Using
+                Assert.Equal(6, lo_Splash.BackgroundImage.Width)
+                lo_Splash.Dispose()
+                Click(lo_Form.btnRemove)
+                Assert.Equal("", Sql("SELECT sscText1 FROM SystemSettingsChild WHERE sspID = 4"))
+                Assert.False(File.Exists(ls_Stored))
+            End Sub)
+    End Sub
+
 End Class
