@@ -24,13 +24,15 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub TrialSplash_ExitClearsSessionAndCloses()
+    Public Sub TrialSplash_RegisterThenExitClearsSessionAndCloses()
         TestApp.Run(
             Sub()
                 gl_UserID = 1
                 clsDataStore.Access.UpdateStatement("UPDATE [User] SET usrSessionID = 'current' WHERE usrID = 1")
                 Dim lo_Splash As frmTrialSplash = DefaultForms.frmTrialSplash
                 lo_Splash.Show()
+                Click(lo_Splash.picREgister)
+                Assert.NotNull(OpenForm(Of frmRegister)())
                 Using New Answers
                     Click(lo_Splash.btnLoginExit)
                 End Using
