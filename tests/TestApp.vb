@@ -82,9 +82,8 @@ Friend Module TestApp
         BackupPath = ""
         Currency = ""
         gl_UserID = 0
-        lg_LicenseType = 0
         lg_Edition = enumEdition.Corporate
-        og_License = New SpinsoKey.License("", "", "", "", SpinsoKey.License.edbtype.MicrosoftAccess, "")
+        gp_SetLicenseObject()
     End Sub
 
     ''' <summary>
@@ -108,7 +107,7 @@ Friend Module TestApp
         ElseIf TypeOf target Is ToolStripItem Then
             DirectCast(target, ToolStripItem).PerformClick()
         Else
-            target.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+            Raise(target, "OnClick", EventArgs.Empty)
         End If
         Application.DoEvents()
     End Sub
