@@ -102,6 +102,7 @@ Friend Module TestApp
     ''' Clicks a button, a menu item or any other control, as the user does.
     ''' </summary>
     Public Sub Click(ByVal target As Object)
+        WaitForPictures()
         If TypeOf target Is Button Then
             DirectCast(target, Button).PerformClick()
         ElseIf TypeOf target Is ToolStripItem Then
@@ -111,6 +112,20 @@ Friend Module TestApp
         End If
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Waits while a picture box of an open form still loads its ImageLocation: Mono loads it in the
+    ''' background and refuses another address meanwhile, and a user clicks once the pictures show.
+    ''' </summary>
+    Private Sub WaitForPictures()
+        Dim lo_Download As FieldInfo = GetType(PictureBox).GetField("image_download", BindingFlags.Instance Or BindingFlags.NonPublic)
+        WaitFor(Function() Not Application.OpenForms.Cast(Of Form)().SelectMany(AddressOf Controls).OfType(Of PictureBox)().Any(
+                    Function(p) TypeOf lo_Download.GetValue(p) Is Net.WebClient AndAlso DirectCast(lo_Download.GetValue(p), Net.WebClient).IsBusy))
+    End Sub
+
+    Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) Controls(c).Concat({c}))
+    End Function
 
     ''' <summary>
     ''' Acts on the first form of type T that shows, also while another form is modal.
@@ -146,6 +161,7 @@ Friend Module TestApp
     ''' Raises a control's event through its protected On... method, as user input does.
     ''' </summary>
     Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        WaitForPictures()
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
         Application.DoEvents()
     End Sub
