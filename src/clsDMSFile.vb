@@ -105,7 +105,7 @@ Partial Public Class ClsDMSFile
     End Function
     ' Create the record's folder
     Private Sub wp_CreateDirectory()
-        System.IO.Directory.CreateDirectory(ws_FolderPath)
+        Utility.wp_CreateDirectory(ws_FolderPath)
     End Sub
     'Copy a file 
     Private Sub wp_CopyFlie()

@@ -7,10 +7,6 @@ Public Class CategoryTests
         Return ObjectForm.ObjFrmCategory
     End Function
 
-    Private Shared Function Listed(ByVal form As frmCategory) As String()
-        Return form.grdCategory.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
-    End Function
-
     Private Shared Sub Save(ByVal form As frmCategory, ByVal name As String)
         form.txtCatName.Text = name
         Click(form.btnSave)
@@ -25,7 +21,7 @@ Public Class CategoryTests
                 Using New Answers(ls_Picture, "OK", "OK", "Yes", "OK")
                     Click(lo_Form.btnAdd)
                     Save(lo_Form, "Tea")
-                    Assert.Equal({"Tea"}, Listed(lo_Form))
+                    Assert.Equal({"Tea"}, Listed(lo_Form.grdCategory))
                     Dim ll_CatID As Long = CLng(Sql("SELECT CatID FROM Category"))
                     Dim ls_Stored As String = ws_ApplicationPath & "\Xplore_DMS\Category\" & ll_CatID & "\tea.png"
                     Assert.True(File.Exists(LocalPath(ls_Stored)))
@@ -34,11 +30,11 @@ Public Class CategoryTests
                     ClickRow(lo_Form.grdCategory, 0)
                     Assert.Equal(ls_Stored, lo_Form.picCatImage.ImageLocation)
                     Save(lo_Form, "Green Tea")
-                    Assert.Equal({"Green Tea"}, Listed(lo_Form))
+                    Assert.Equal({"Green Tea"}, Listed(lo_Form.grdCategory))
 
                     ClickRow(lo_Form.grdCategory, 0)
                     Click(lo_Form.btnDelete)
-                    Assert.Empty(Listed(lo_Form))
+                    Assert.Empty(Listed(lo_Form.grdCategory))
                     Assert.Equal(0L, Sql("SELECT COUNT(1) FROM Product"))
                     Assert.False(File.Exists(LocalPath(ls_Stored)))
                 End Using
@@ -88,12 +84,12 @@ Public Class CategoryTests
                 Raise(lo_Form.txtSCatName, "OnGotFocus", EventArgs.Empty)
                 lo_Form.txtSCatName.Text = "tea"
                 Click(lo_Form.btnSearch)
-                Assert.Equal({"Black Tea", "Green Tea"}, Listed(lo_Form))
+                Assert.Equal({"Black Tea", "Green Tea"}, Listed(lo_Form.grdCategory))
                 For Each ls_Special As String In {"'", """", "[", "]"}
                     lo_Form.txtSCatName.Text = "te" & ls_Special
                     Click(lo_Form.btnSearch)
                     Assert.StartsWith("A search string cannot contain", lo_Form.errProvider.GetError(lo_Form.TlStrip))
-                    Assert.Equal({"Black Tea", "Green Tea"}, Listed(lo_Form))
+                    Assert.Equal({"Black Tea", "Green Tea"}, Listed(lo_Form.grdCategory))
                 Next
             End Sub)
     End Sub

@@ -7,10 +7,6 @@ Public Class ProductTests
         Return ObjectForm.ObjFrmProduct
     End Function
 
-    Private Shared Function Listed(ByVal form As frmProduct) As String()
-        Return form.grdProduct.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
-    End Function
-
     Private Shared Function AddCategory(ByVal name As String) As Long
         Return clsDataStore.Access.InsertStatement("INSERT INTO Category(catName) VALUES('" & name & "')")
     End Function
@@ -34,7 +30,7 @@ Public Class ProductTests
                     lo_Form.cboProCategory.SelectedIndex = 0
                     lo_Form.chkOutOfStock.Checked = True
                     Click(lo_Form.btnSave)
-                    Assert.Equal({"Assam"}, Listed(lo_Form))
+                    Assert.Equal({"Assam"}, Listed(lo_Form.grdProduct))
                     Dim ll_ProID As Long = CLng(Sql("SELECT ProID FROM Product"))
                     Assert.Equal("A1|Strong|12.5|10.0|" & ll_CatID & "|1|front.png|back.png|box.png|1",
                                  Sql("SELECT proCode || '|' || proDescription || '|' || proPrice || '|' || proSpPrice || '|' || catID || '|' || proOutOfStock || '|' || proImage1 || '|' || proImage2 || '|' || proImage3 || '|' || proIsActive FROM Product"))
@@ -48,11 +44,11 @@ Public Class ProductTests
                     Assert.Equal(ls_Folder & "\back.png", lo_Form.picPromage2.ImageLocation)
                     lo_Form.txtProName.Text = "Assam Gold"
                     Click(lo_Form.btnSave)
-                    Assert.Equal({"Assam Gold"}, Listed(lo_Form))
+                    Assert.Equal({"Assam Gold"}, Listed(lo_Form.grdProduct))
 
                     ClickRow(lo_Form.grdProduct, 0)
                     Click(lo_Form.btnDelete)
-                    Assert.Empty(Listed(lo_Form))
+                    Assert.Empty(Listed(lo_Form.grdProduct))
                     Assert.False(File.Exists(LocalPath(ls_Folder & "\front.png")))
                 End Using
             End Sub)
@@ -126,11 +122,11 @@ Public Class ProductTests
                 Raise(lo_Form.txtSProName, "OnGotFocus", EventArgs.Empty)
                 lo_Form.txtSProName.Text = "assam"
                 Click(lo_Form.btnSearch)
-                Assert.Equal({"Assam", "Assam Gold"}, Listed(lo_Form))
+                Assert.Equal({"Assam", "Assam Gold"}, Listed(lo_Form.grdProduct))
                 lo_Form.txtSProName.Text = "[a"
                 Click(lo_Form.btnSearch)
                 Assert.StartsWith("A search string cannot contain", lo_Form.errProvider.GetError(lo_Form.TlStrip))
-                Assert.Equal({"Assam", "Assam Gold"}, Listed(lo_Form))
+                Assert.Equal({"Assam", "Assam Gold"}, Listed(lo_Form.grdProduct))
             End Sub)
     End Sub
 

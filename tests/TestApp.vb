@@ -120,7 +120,7 @@ Friend Module TestApp
     Private Sub WaitForPictures()
         Dim lo_Download As FieldInfo = GetType(PictureBox).GetField("image_download", BindingFlags.Instance Or BindingFlags.NonPublic)
         WaitFor(Function() Not Application.OpenForms.Cast(Of Form)().SelectMany(AddressOf Controls).OfType(Of PictureBox)().Any(
-                    Function(p) TypeOf lo_Download.GetValue(p) Is Net.WebClient AndAlso DirectCast(lo_Download.GetValue(p), Net.WebClient).IsBusy))
+                    Function(p) If(TryCast(lo_Download.GetValue(p), Net.WebClient)?.IsBusy, False)))
     End Sub
 
     Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -173,6 +173,13 @@ Friend Module TestApp
         grid.CurrentCell = grid.Rows(row).Cells(1)
         Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(1, row))
     End Sub
+
+    ''' <summary>
+    ''' The text of the second column of each row of a master grid: the names it lists.
+    ''' </summary>
+    Public Function Listed(ByVal grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
+    End Function
 
     ''' <summary>
     ''' The main window, as the administrator reaches it after logging in.
