@@ -15,7 +15,8 @@ Public Class frmBrowseCategory
     Dim ll_TotalRows As Long = 0
     ''' <summary>
     ''' Set once wp_Exit has begun: the Application.Exit it calls closes this form again, and Mono's
-    ''' Application.Exit, unlike .NET's, does not ignore that second call.
+    ''' Application.Exit, unlike .NET's, does not ignore that second call. A forced logout sets it
+    ''' too, so that the stored session, which belongs to the newer login, is not cleared.
     ''' </summary>
     Dim wb_Exiting As Boolean = False
     ''' <summary>
@@ -141,6 +142,7 @@ Public Class frmBrowseCategory
             If CStr(ls_SessionID) <> gs_SessionID Then
                 MsgBox("Your session has been forcefully logged out by administrator." & vbCrLf & _
                   "Kindly contact administrator for more details", MsgBoxStyle.Critical, "Xplore")
+                wb_Exiting = True
                 Application.Exit()
             End If
         Catch ex As Exception

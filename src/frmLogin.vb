@@ -229,7 +229,7 @@ Public Class frmLogin
             LoginID = txtLogin.Text
             If wl_TryCount < 3 Then
                 wp_Login()
-                If gs_SessionID = "" And gl_UserID <> -1 Then
+                If gl_UserID > 0 And log_SessionID = "" Then
                     gs_SessionID = GenerateSessionID()
                     wp_UpdatesessionID()
                 End If

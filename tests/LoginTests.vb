@@ -38,6 +38,37 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub Login_AfterAWrongPasswordStoresTheSessionOfTheTryThatPasses()
+        TestApp.Run(
+            Sub()
+                Dim lo_Login As frmLogin = ShowLogin("admin", "wrong")
+                Using lo_Answers As New Answers("OK")
+                    Click(lo_Login.btnLogin)
+                End Using
+                lo_Login.txtPassword.Text = "demo"
+                Click(lo_Login.btnLogin)
+                Assert.NotNull(OpenForm(Of frmTrialSplash)())
+                Assert.NotEqual("", gs_SessionID)
+                Assert.Equal(gs_SessionID, Sql("SELECT usrSessionID FROM [User] WHERE usrID = 1"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Login_NoToTerminatingKeepsTheStoredSession()
+        TestApp.Run(
+            Sub()
+                clsDataStore.Access.UpdateStatement("UPDATE [User] SET usrSessionID = 'old session' WHERE usrID = 1")
+                Dim lo_Login As frmLogin = ShowLogin("admin", "demo")
+                Using lo_Answers As New Answers("No")
+                    Click(lo_Login.btnLogin)
+                    Assert.Contains("Do you wish to terminate your login?", lo_Answers.Text)
+                End Using
+                Assert.Null(OpenForm(Of frmTrialSplash)())
+                Assert.Equal("old session", Sql("SELECT usrSessionID FROM [User] WHERE usrID = 1"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Login_ExitsAfterThreeWrongTries()
         TestApp.Run(
             Sub()
