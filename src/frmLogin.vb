@@ -467,10 +467,10 @@ Public Class frmLogin
     End Sub
     Private Sub wp_Button_exit()
         Try
-            Application.Exit()
             If lg_LicenseType = 0 Or lg_LicenseType = 1 Then
                 wp_ProcessInfo("http://www.galbetia.example/Xplore/index.htm" & gs_ExitURL)
             End If
+            Application.Exit()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

@@ -67,14 +67,13 @@ Public Class frmLoginAs
 
     Private Sub wp_Button_exit()
         Try
-            Application.Exit()
-            ' Application.Exit only asks the message loops to end after this handler returns, so
-            ' the licence check below still runs. The exit page opens only for licence types 0 and
-            ' 1.
+            ' The exit page opens only for licence types 0 and 1, and before Application.Exit: a
+            ' message box shown after it would take the quit on Mono.
             If lg_LicenseType = 0 Or lg_LicenseType = 1 Then
                 Dim URLcis As String = "http://www.vendor.example/Xplore/index.htm" + gs_ExitURL
                 Call wp_ProcessInfo(URLcis)
             End If
+            Application.Exit()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

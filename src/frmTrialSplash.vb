@@ -104,12 +104,9 @@ Public Class frmTrialSplash
 
     Private Sub wp_Button_exit()
         Try
-            ' Application.Exit returns after asking the forms to close, so the browser page below
-            ' still opens.
-            Application.Exit()
-
             ' License types 0 and 1 always open the exit page. Type 4 opens it only when expired,
-            ' and any other type opens nothing.
+            ' and any other type opens nothing. The page opens first: a message box shown after
+            ' Application.Exit would take the quit on Mono.
             If lg_LicenseType = 0 Or lg_LicenseType = 1 Then
                 wp_ProcessInfo("http://www.vendor.example/Xplore/Index.htm" & gs_ExitURL) ''Proprietary Webcode 
             ElseIf lg_LicenseType = 4 Then
@@ -117,6 +114,7 @@ Public Class frmTrialSplash
                     wp_ProcessInfo("http://www.vendor.example/Xplore/Index.htm" & gs_ExitURL)
                 End If
             End If
+            Application.Exit()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

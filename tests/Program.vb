@@ -10,7 +10,8 @@ Module Program
 
     Private ReadOnly wo_Scenarios As New Dictionary(Of String, Action) From {
         {"LoginThreeTimesWrong", AddressOf LoginThreeTimesWrong},
-        {"LoginWithStoredSession", AddressOf LoginWithStoredSession}}
+        {"LoginWithStoredSession", AddressOf LoginWithStoredSession},
+        {"TrialSplashExit", AddressOf TrialSplashExit}}
 
     Function Main(ByVal args() As String) As Integer
         Dim lo_Thread As New Thread(
@@ -20,6 +21,7 @@ Module Program
                 wo_Scenarios(args(0))()
             End Sub)
         lo_Thread.SetApartmentState(ApartmentState.STA)
+        lo_Thread.IsBackground = True
         lo_Thread.Start()
         lo_Thread.Join(TimeSpan.FromMinutes(1))
         Return 1
@@ -57,6 +59,18 @@ Module Program
         Dim lo_Login As frmLogin = ShowLogin("demo")
         Dim lo_Answers As New Answers("Yes", "OK") With {.Echo = True}
         Click(lo_Login.btnLogin)
+    End Sub
+
+    ''' <summary>
+    ''' The trial splash's X clicked inside the message loop that Sub main runs, with no DoEvents
+    ''' after it (that would take the quit); End follows once that loop has ended.
+    ''' </summary>
+    Private Sub TrialSplashExit()
+        Dim lo_Answers As New Answers("OK") With {.Echo = True}
+        WhenShown(Of frmTrialSplash)(Sub(s) s.btnLoginExit.PerformClick())
+        DefaultForms.frmTrialSplash.Show()
+        Application.Run()
+        End
     End Sub
 
 End Module

@@ -42,6 +42,16 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub TrialSplash_ExitEndsTheProgramAfterTheExitPage()
+        TestApp.Run(
+            Sub()
+                Dim lo_Result = Program.RunEnding("TrialSplashExit")
+                Assert.True(lo_Result.Item1 = 0, lo_Result.Item2)
+                Assert.StartsWith("Xplore: ", lo_Result.Item2)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Wizard_FinishSavesSuggestedCatalogueUnderFirstCategory()
         TestApp.Run(
             Sub()
