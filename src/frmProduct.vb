@@ -182,6 +182,7 @@ Public Class frmProduct
             txtProPrice.Text = ""
             txtProSpPrice.Text = ""
 
+            If cboProCategory.Items.Count > 0 Then cboProCategory.SelectedIndex = 0
             cboProCategory.SelectedIndex = -1
             chkOutOfStock.Checked = False
             chkIsActive.Checked = True

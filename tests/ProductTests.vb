@@ -73,6 +73,25 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub Product_AfterASaveRefusesNewProductWithoutCategory()
+        TestApp.Run(
+            Sub()
+                AddCategory("Tea")
+                AddCategory("Dessert")
+                Dim lo_Form As frmProduct = OpenProducts()
+                Using New Answers
+                    lo_Form.txtProName.Text = "Cake"
+                    lo_Form.cboProCategory.SelectedIndex = 1
+                    Click(lo_Form.btnSave)
+                    lo_Form.txtProName.Text = "Mint Tea"
+                    Click(lo_Form.btnSave)
+                End Using
+                Assert.Equal("Please enter Category", lo_Form.errProvider.GetError(lo_Form.cboProCategory))
+                Assert.Equal(1L, Sql("SELECT COUNT(1) FROM Product"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Product_TrialRefusesFiftyFirstProduct()
         TestApp.Run(
             Sub()
