@@ -4,7 +4,7 @@ Imports System.Threading
 ''' Runs a scenario that ends in the program's own End statement, in a process of its own, so that
 ''' End does not end the test run: Xplore.Tests.exe scenario applicationFolder. Each message box the
 ''' scenario answers is written to standard output; the exit code is 0 when End ended the process
-''' and 1 when the scenario ran to its end without it.
+''' and 1 when the scenario ran to its end, or for a minute, without it.
 ''' </summary>
 Module Program
 
