@@ -9,10 +9,14 @@ Public Class LoginTests
     End Function
 
     <Fact>
-    Public Sub Login_TrialAdminReachesTrialSplashAndStoresSession()
+    Public Sub Login_TrialAdminAfterAWrongPasswordReachesTrialSplashAndStoresSession()
         TestApp.Run(
             Sub()
-                Dim lo_Login As frmLogin = ShowLogin("admin", "demo")
+                Dim lo_Login As frmLogin = ShowLogin("admin", "wrong")
+                Using New Answers("OK")
+                    Click(lo_Login.btnLogin)
+                End Using
+                lo_Login.txtPassword.Text = "demo"
                 Click(lo_Login.btnLogin)
                 Assert.NotNull(OpenForm(Of frmTrialSplash)())
                 Assert.False(lo_Login.Visible)
@@ -34,22 +38,6 @@ Public Class LoginTests
                 End Using
                 Assert.Null(OpenForm(Of frmTrialSplash)())
                 Assert.Equal("", CStr(Sql("SELECT " & ClsFieldParser.FieldIsNull("usrSessionID", "") & " FROM [User]")))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Login_AfterAWrongPasswordStoresTheSessionOfTheTryThatPasses()
-        TestApp.Run(
-            Sub()
-                Dim lo_Login As frmLogin = ShowLogin("admin", "wrong")
-                Using lo_Answers As New Answers("OK")
-                    Click(lo_Login.btnLogin)
-                End Using
-                lo_Login.txtPassword.Text = "demo"
-                Click(lo_Login.btnLogin)
-                Assert.NotNull(OpenForm(Of frmTrialSplash)())
-                Assert.NotEqual("", gs_SessionID)
-                Assert.Equal(gs_SessionID, Sql("SELECT usrSessionID FROM [User] WHERE usrID = 1"))
             End Sub)
     End Sub
 
