@@ -314,6 +314,10 @@ Public Class clsDataStore
                     oConnection.Open()
                     oTransaction = oConnection.BeginTransaction()
                 Catch ex As Exception
+                    ' A connection that failed to open or to begin is dropped, so later calls run
+                    ' stand-alone.
+                    If Not IsNothing(oConnection) Then oConnection.Dispose()
+                    oConnection = Nothing
                     Throw ex
                 End Try
             End Sub
@@ -329,10 +333,13 @@ Public Class clsDataStore
                 Try
                     ' Commit must come before disposal, since disposing the connection of a
                     ' pending transaction rolls the work back. If Commit throws, nothing is
-                    ' disposed, so the caller can still call RollbackTransaction.
+                    ' disposed, so the caller can still call RollbackTransaction. Both fields are
+                    ' then cleared, as after a rollback.
                     oTransaction.Commit()
                     oTransaction.Dispose()
                     oConnection.Dispose()
+                    oConnection = Nothing
+                    oTransaction = Nothing
                 Catch ex As Exception
                     Throw ex
                 End Try
@@ -630,7 +637,7 @@ Public Class clsDataStore
                         tblParameters = New DataTable
                         'Add Coloumns
                         tblParameters.Columns.Add("ParameterName")
-                        tblParameters.Columns.Add("ParameterValue")
+                        tblParameters.Columns.Add("ParameterValue", GetType(Object))
                     End If
                     newParameterrow = tblParameters.NewRow
                     'Fill The data
@@ -682,15 +689,15 @@ Public Class clsDataStore
 
                     SPadapFillstmt.SelectCommand = cmdFillSPstmt
                     SPadapFillstmt.Fill(fillTable)
+                    Return fillTable
+                Catch ex As Exception
+                    Throw ex
+                Finally
                     If bo_CloseConnection Then
                         oConnection.Close()
                         oConnection.Dispose()
                         oConnection = Nothing
                     End If
-                    Return fillTable
-                Catch ex As Exception
-                    Throw ex
-                Finally
                     SPadapFillstmt.Dispose()
                     cmdFillSPstmt.Dispose()
                     ' The queued parameters are dropped whether the call succeeds or fails, so

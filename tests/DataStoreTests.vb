@@ -24,4 +24,17 @@ Public Class DataStoreTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Transaction_AfterCommitRunsStandAloneAgain()
+        TestApp.Run(
+            Sub()
+                Dim lo_Transaction As New clsDataStore.Access.Transaction
+                lo_Transaction.BeginTransaction()
+                lo_Transaction.InsertStatement("INSERT INTO Category(catName) VALUES('Kept')")
+                lo_Transaction.CommitTransaction()
+                lo_Transaction.InsertStatement("INSERT INTO Category(catName) VALUES('Later')")
+                Assert.Equal(2L, Sql("SELECT COUNT(1) FROM Category"))
+            End Sub)
+    End Sub
+
 End Class
