@@ -163,7 +163,7 @@ Public Class frmLogin
             psiProcessStartInfo.UseShellExecute = True
             psiProcessStartInfo.WindowStyle = ProcessWindowStyle.Maximized
             myProcess.StartInfo = psiProcessStartInfo
-            Process.Start(psiProcessStartInfo)
+            Process.Start(psiProcessStartInfo)?.Dispose()
             myProcess.Dispose()
             psiProcessStartInfo = Nothing
 
@@ -214,8 +214,8 @@ Public Class frmLogin
                         MsgBox("Please enter Correct Login and Password", MsgBoxStyle.Critical, "Xplore")
                     End If
                     wp_Clear()
+                    wl_TryCount = wl_TryCount + 1
                 End If
-                wl_TryCount = wl_TryCount + 1
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
@@ -308,6 +308,7 @@ Public Class frmLogin
             If wf_IsValidDataVersion() = False Then
                 MsgBox("Invalid Database file" & vbNewLine & "You may have restored backup that is not compatible with this version of Xplore." & vbNewLine & "For more information, kindly contact Galbetia.example", MsgBoxStyle.Critical, "Xplore")
                 Application.Exit()
+                Exit Sub
             End If
             If ClsTerminalServices.IsTerminalServices Then
                 picthinclient.Visible = True

@@ -84,6 +84,21 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub Login_InvalidDataVersionStopsBeforeTheLicenceChecks()
+        TestApp.Run(
+            Sub()
+                clsDataStore.Access.UpdateStatement("UPDATE DataVersion SET davID = 2")
+                Dim lo_Login As frmLogin = ShowLogin("admin", "demo")
+                Using lo_Answers As New Answers("OK")
+                    Click(lo_Login.btnLogin)
+                    Assert.Single(lo_Answers.Shown)
+                    Assert.StartsWith("Xplore: Invalid Database file", lo_Answers.Text)
+                End Using
+                Assert.Null(OpenForm(Of frmTrialSplash)())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Login_TerminatesStoredSessionAndAsksToLogInAgain()
         TestApp.Run(
             Sub()
