@@ -166,19 +166,19 @@ Public Class frmCategory
             ' the file by stored name, marks it deleted and saves under the product ID.
             For Each dr As DataRow In Dt_Product.Rows
                 ow_DMSFile1 = New ClsDMSFile
-                ow_DMSFile1.RetrieveFile(CStr(dr.Item("proImage1")), "Product", CLng(dr.Item("ProID")))
+                ow_DMSFile1.RetrieveFile(IIf(IsDBNull(dr.Item("proImage1")), "", dr.Item("proImage1")), "Product", CLng(dr.Item("ProID")))
                 ow_DMSFile1.DeleteFile()
                 ow_DMSFile1.Save("Product", dr.Item("ProID"))
                 ow_DMSFile1 = Nothing
 
                 ow_DMSFile2 = New ClsDMSFile
-                ow_DMSFile2.RetrieveFile(CStr(dr.Item("proImage2")), "Product", CLng(dr.Item("ProID")))
+                ow_DMSFile2.RetrieveFile(IIf(IsDBNull(dr.Item("proImage2")), "", dr.Item("proImage2")), "Product", CLng(dr.Item("ProID")))
                 ow_DMSFile2.DeleteFile()
                 ow_DMSFile2.Save("Product", dr.Item("ProID"))
                 ow_DMSFile2 = Nothing
 
                 ow_DMSFile3 = New ClsDMSFile
-                ow_DMSFile3.RetrieveFile(CStr(dr.Item("proImage3")), "Product", CLng(dr.Item("ProID")))
+                ow_DMSFile3.RetrieveFile(IIf(IsDBNull(dr.Item("proImage3")), "", dr.Item("proImage3")), "Product", CLng(dr.Item("ProID")))
                 ow_DMSFile3.DeleteFile()
                 ow_DMSFile3.Save("Product", dr.Item("ProID"))
                 ow_DMSFile3 = Nothing
@@ -307,7 +307,7 @@ Public Class frmCategory
         Try
             ' Rows with the current ID are excluded, so an edit that keeps its own name does not
             ' count as a duplicate; when adding, lw_CatID is 0.
-            ls_Sql = "SELECT COUNT(1) FROM Category WHERE  catName ='" & txtCatName.Text.Replace("'", "''") & "'And CatID <> " & lw_CatID
+            ls_Sql = "SELECT COUNT(1) FROM Category WHERE  catName ='" & Trim(txtCatName.Text.Replace("'", "''")) & "'And CatID <> " & lw_CatID
             Return CLng(clsDataStore.Access.GetSingleValue(ls_Sql))
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "wf_DuplicateName()")
@@ -411,7 +411,7 @@ Public Class frmCategory
             info_Start.UseShellExecute = True
             info_Start.WindowStyle = ProcessWindowStyle.Maximized
             ps_Start.StartInfo = info_Start
-            Process.Start(info_Start)
+            Process.Start(info_Start)?.Dispose()
             ps_Start.Dispose()
             info_Start = Nothing
         Catch ex As Exception
@@ -647,8 +647,11 @@ Public Class frmCategory
         '-----------------------------------------------------------------------
         Try
             If Me.grdCategory.RowCount > 0 Then
-                ' Reads the hidden ID from column 0 of the current row and reloads the fields as
-                ' the user moves with the keyboard.
+                ' Clears the previous record, keeping the focus on the grid, then reads the hidden
+                ' ID from column 0 of the current row and reloads the fields as the user moves
+                ' with the keyboard.
+                wp_Clear()
+                grdCategory.Focus()
                 lw_CatID = CInt(grdCategory.Item(0, grdCategory.CurrentRow.Index).Value)
                 wp_Retrieve()
             End If
@@ -685,6 +688,7 @@ Public Class frmCategory
                     MsgBox("Invalid File Format" & vbCrLf & "Please Valid Image File", MsgBoxStyle.Critical, "Xplore")
                 End If
             End If
+            op_OpenDailog.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

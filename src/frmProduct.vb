@@ -447,7 +447,7 @@ Public Class frmProduct
             ' The current ProID is excluded, so an edited product does not clash with its own
             ' name. For a new record lw_ProID is 0, so every row is compared.
             sw_SQL = "SELECT COUNT(1) FROM Product " & _
-                     "WHERE  proName ='" & txtProName.Text.Replace("'", "''") & "'" & _
+                     "WHERE  proName ='" & Trim(txtProName.Text.Replace("'", "''")) & "'" & _
                      "And ProID <> " & lw_ProID
 
             ' If the query fails, the message is shown and the function returns 0, which
@@ -541,7 +541,7 @@ Public Class frmProduct
             oStartInfo.UseShellExecute = True
             oStartInfo.WindowStyle = ProcessWindowStyle.Maximized
             oProcess.StartInfo = oStartInfo
-            Process.Start(oStartInfo)
+            Process.Start(oStartInfo)?.Dispose()
             oProcess.Dispose()
             oStartInfo = Nothing
         Catch ex As Exception
@@ -717,8 +717,11 @@ Public Class frmProduct
     Private Sub grdProduct_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdProduct.KeyUp
         Try
             If grdProduct.RowCount > 0 Then
-                ' Any key released in the grid reloads the product on the current row, so arrow
-                ' keys move through records.
+                ' Any key released in the grid clears the previous product, keeping the focus on
+                ' the grid, and reloads the product on the current row, so arrow keys move through
+                ' records.
+                wp_Clear()
+                grdProduct.Focus()
                 lw_ProID = CInt(grdProduct.Item(0, grdProduct.CurrentRow.Index).Value)
                 wp_Retrieve()
             End If

@@ -26,6 +26,10 @@ Public Class CategoryTests
                     Dim ls_Stored As String = ws_ApplicationPath & "\Xplore_DMS\Category\" & ll_CatID & "\tea.png"
                     Assert.True(File.Exists(LocalPath(ls_Stored)))
                     clsDataStore.Access.InsertStatement("INSERT INTO Product(proName, CatID) VALUES('Assam', " & ll_CatID & ")")
+                    Dim ll_ProID As Long = clsDataStore.Access.InsertStatement("INSERT INTO Product(proName, CatID, proImage1, proImage2) VALUES('Darjeeling', " & ll_CatID & ", 'leaf.png', NULL)")
+                    Dim ls_Leaf As String = LocalPath(ws_ApplicationPath & "\Xplore_DMS\Product\" & ll_ProID & "\leaf.png")
+                    Directory.CreateDirectory(Path.GetDirectoryName(ls_Leaf))
+                    File.Copy(NewPicture("leaf.png"), ls_Leaf)
 
                     ClickRow(lo_Form.grdCategory, 0)
                     Assert.Equal(ls_Stored, lo_Form.picCatImage.ImageLocation)
@@ -37,6 +41,7 @@ Public Class CategoryTests
                     Assert.Empty(Listed(lo_Form.grdCategory))
                     Assert.Equal(0L, Sql("SELECT COUNT(1) FROM Product"))
                     Assert.False(File.Exists(LocalPath(ls_Stored)))
+                    Assert.False(File.Exists(ls_Leaf))
                 End Using
             End Sub)
     End Sub
@@ -48,12 +53,31 @@ Public Class CategoryTests
                 Dim lo_Form As frmCategory = OpenCategories()
                 Using New Answers("OK")
                     Save(lo_Form, "Tea")
+                    Save(lo_Form, "")
+                    Assert.Equal("Please enter a Category Name", lo_Form.errProvider.GetError(lo_Form.txtCatName))
+                    Save(lo_Form, " TEA")
+                    Assert.Equal("Category Name Already Exists", lo_Form.errProvider.GetError(lo_Form.txtCatName))
                 End Using
-                Save(lo_Form, "")
-                Assert.Equal("Please enter a Category Name", lo_Form.errProvider.GetError(lo_Form.txtCatName))
-                Save(lo_Form, "TEA")
-                Assert.Equal("Category Name Already Exists", lo_Form.errProvider.GetError(lo_Form.txtCatName))
                 Assert.Equal(1L, Sql("SELECT COUNT(1) FROM Category"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Category_ArrowKeyLoadsTheNextCategoryWithoutThePreviousPicture()
+        TestApp.Run(
+            Sub()
+                clsDataStore.Access.InsertStatement("INSERT INTO Category(catName) VALUES('Coffee')")
+                Dim lo_Form As frmCategory = OpenCategories()
+                Using New Answers(NewPicture("tea.png"), "OK", "OK")
+                    Click(lo_Form.btnAdd)
+                    Save(lo_Form, "Tea")
+                    ClickRow(lo_Form.grdCategory, 1)
+                    lo_Form.grdCategory.CurrentCell = lo_Form.grdCategory.Rows(0).Cells(1)
+                    Raise(lo_Form.grdCategory, "OnKeyUp", New KeyEventArgs(Keys.Up))
+                    Assert.Equal("", lo_Form.picCatImage.ImageLocation)
+                    Click(lo_Form.btnSave)
+                End Using
+                Assert.Equal("", Sql("SELECT " & ClsFieldParser.FieldIsNull("catImagePath", "''") & " FROM Category WHERE catName = 'Coffee'"))
             End Sub)
     End Sub
 

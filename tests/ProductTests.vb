@@ -61,14 +61,38 @@ Public Class ProductTests
                 AddCategory("Tea")
                 clsDataStore.Access.InsertStatement("INSERT INTO Product(proName) VALUES('Assam')")
                 Dim lo_Form As frmProduct = OpenProducts()
-                Click(lo_Form.btnSave)
-                Assert.Equal("Please enter a Product Name", lo_Form.errProvider.GetError(lo_Form.txtProName))
-                Assert.Equal("Please enter Category", lo_Form.errProvider.GetError(lo_Form.cboProCategory))
-                lo_Form.txtProName.Text = "assam"
-                lo_Form.cboProCategory.SelectedIndex = 0
-                Click(lo_Form.btnSave)
-                Assert.Equal("Product Name Already Exists", lo_Form.errProvider.GetError(lo_Form.txtProName))
+                Using New Answers
+                    Click(lo_Form.btnSave)
+                    Assert.Equal("Please enter a Product Name", lo_Form.errProvider.GetError(lo_Form.txtProName))
+                    Assert.Equal("Please enter Category", lo_Form.errProvider.GetError(lo_Form.cboProCategory))
+                    lo_Form.txtProName.Text = " assam"
+                    lo_Form.cboProCategory.SelectedIndex = 0
+                    Click(lo_Form.btnSave)
+                    Assert.Equal("Product Name Already Exists", lo_Form.errProvider.GetError(lo_Form.txtProName))
+                End Using
                 Assert.Equal(1L, Sql("SELECT COUNT(1) FROM Product"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Product_ArrowKeyLoadsTheNextProductWithoutThePreviousPictures()
+        TestApp.Run(
+            Sub()
+                Dim ll_CatID As Long = AddCategory("Tea")
+                clsDataStore.Access.InsertStatement("INSERT INTO Product(proName, CatID) VALUES('Darjeeling', " & ll_CatID & ")")
+                Dim lo_Form As frmProduct = OpenProducts()
+                Using New Answers(NewPicture("front.png"), "OK", "OK")
+                    Click(lo_Form.btnAdd1)
+                    lo_Form.txtProName.Text = "Assam"
+                    lo_Form.cboProCategory.SelectedIndex = 0
+                    Click(lo_Form.btnSave)
+                    ClickRow(lo_Form.grdProduct, 0)
+                    lo_Form.grdProduct.CurrentCell = lo_Form.grdProduct.Rows(1).Cells(1)
+                    Raise(lo_Form.grdProduct, "OnKeyUp", New KeyEventArgs(Keys.Down))
+                    Assert.Equal("", lo_Form.picPromage1.ImageLocation)
+                    Click(lo_Form.btnSave)
+                End Using
+                Assert.Equal("", Sql("SELECT proImage1 FROM Product WHERE proName = 'Darjeeling'"))
             End Sub)
     End Sub
 
