@@ -51,11 +51,11 @@ Public Class frmDisplayScreenSaver
 
             wp_Fill()
 
-            wp_ShowImages()
-
-            ' The first picture is already shown above, so the timer only drives the later changes
-            ' every 3000 ms.
+            ' The timer drives the changes after the first picture, every 3000 ms. It is started
+            ' before that picture is shown, so a picture that cannot be shown stops it.
             tmrDSS.Enabled = True
+
+            wp_ShowImages()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Xplore")
         End Try
@@ -139,6 +139,9 @@ Public Class frmDisplayScreenSaver
 
 
         Catch ex As Exception
+            ' The changes stop at a picture that cannot be shown, so its error is not shown again
+            ' on every tick; Load starts them again the next time the screen saver opens.
+            tmrDSS.Enabled = False
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Xplore")
         Finally
             lobjCDMSFile = Nothing

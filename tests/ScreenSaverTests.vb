@@ -52,4 +52,21 @@ Public Class ScreenSaverTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ScreenSaver_MissingPictureIsReportedOnceAndTheChangesStop()
+        TestApp.Run(
+            Sub()
+                Dim ll_SSID As Long = clsDataStore.Access.InsertStatement("INSERT INTO ScreenSaver(ssImage1, ssImage2) VALUES('sea.png', 'gone.png')")
+                Dim ls_Folder As String = LocalPath(ws_ApplicationPath & "\Xplore_DMS\ScreenSaver\" & ll_SSID)
+                Directory.CreateDirectory(ls_Folder)
+                File.Copy(NewPicture("sea.png"), Path.Combine(ls_Folder, "sea.png"))
+                Using lo_Answers As New Answers("OK")
+                    Dim lo_Saver As New frmDisplayScreenSaver
+                    lo_Saver.Show()
+                    WaitFor(Function() lo_Answers.Shown.Count > 0)
+                    Assert.False(lo_Saver.tmrDSS.Enabled)
+                End Using
+            End Sub)
+    End Sub
+
 End Class
