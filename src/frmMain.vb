@@ -124,7 +124,7 @@ Public Class frmMain
         Try
             str_FileName = ws_ApplicationPath & "\Help\Getting started-Xplore.doc"
             If File.Exists(str_FileName) Then
-                Process.Start(str_FileName)
+                Process.Start(str_FileName)?.Dispose()
             Else
                 MsgBox("Specified file not found", MsgBoxStyle.Critical, "Xplore")
             End If
@@ -224,7 +224,7 @@ Public Class frmMain
             psi.WindowStyle = ProcessWindowStyle.Maximized
             ProcessDBFolder.StartInfo = psi
 
-            Process.Start(psi)
+            Process.Start(psi)?.Dispose()
 
             ProcessDBFolder.Dispose()
             psi = Nothing
@@ -264,6 +264,7 @@ Public Class frmMain
         Dim SQLString As String
         Dim objZip As ZipHelper
         Dim fileName As String
+        Dim ls_NewDMS As String = ws_ApplicationPath & "\Xplore_DMS_Restore"
 
         Try
             BupOF = New OpenFileDialog
@@ -280,32 +281,39 @@ Public Class frmMain
             objZip = New ZipHelper
             fileName = BupOF.FileName
             'Unzip
+            ' What an earlier, failed restore left in the fixed folders is removed first, so it
+            ' cannot mix with this archive.
+            If IO.Directory.Exists(gs_RestorePath) Then IO.Directory.Delete(gs_RestorePath, True)
+            If IO.Directory.Exists(ls_NewDMS) Then IO.Directory.Delete(ls_NewDMS, True)
             wp_CreateDirectory(gs_RestorePath)
 
             objZip.ExtractFilesFromZip(fileName, gs_RestorePath, "")
 
-            ' The database is copied first. If the archive holds no Xplore.mdb, File.Copy throws
-            ' before any existing document folder is deleted.
-            IO.File.Copy(gs_RestorePath & "\Xplore.mdb", ws_ApplicationPath & "\DB\Xplore.mdb", True)
-
             ' The whole document store is replaced. Only the Category, Product, ScreenSaver and
             ' Branding folders are copied back, so any other folder in the archive is dropped.
-            IO.Directory.Delete(ws_ApplicationPath & "\Xplore_DMS", True)
-            IO.Directory.CreateDirectory(ws_ApplicationPath & "\Xplore_DMS")
+            ' They are copied into a new store beside the old one, which stays as it is until
+            ' every copy has succeeded.
+            IO.Directory.CreateDirectory(ls_NewDMS)
 
             If IO.Directory.Exists(gs_RestorePath & "\Category") = True Then
-                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Category", ws_ApplicationPath & "\Xplore_DMS\Category", True)
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Category", ls_NewDMS & "\Category", True)
             End If
 
             If IO.Directory.Exists(gs_RestorePath & "\Product") = True Then
-                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Product", ws_ApplicationPath & "\Xplore_DMS\Product", True)
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Product", ls_NewDMS & "\Product", True)
             End If
             If IO.Directory.Exists(gs_RestorePath & "\ScreenSaver") = True Then
-                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\ScreenSaver", ws_ApplicationPath & "\Xplore_DMS\ScreenSaver", True)
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\ScreenSaver", ls_NewDMS & "\ScreenSaver", True)
             End If
             If IO.Directory.Exists(gs_RestorePath & "\Branding") = True Then
-                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Branding", ws_ApplicationPath & "\Xplore_DMS\Branding", True)
+                My.Computer.FileSystem.CopyDirectory(gs_RestorePath & "\Branding", ls_NewDMS & "\Branding", True)
             End If
+
+            ' The database is copied next. If the archive holds no Xplore.mdb, File.Copy throws
+            ' before the existing document store is replaced.
+            IO.File.Copy(gs_RestorePath & "\Xplore.mdb", ws_ApplicationPath & "\DB\Xplore.mdb", True)
+            IO.Directory.Delete(ws_ApplicationPath & "\Xplore_DMS", True)
+            IO.Directory.Move(ls_NewDMS, ws_ApplicationPath & "\Xplore_DMS")
             ' The fixed extraction folder is removed only after every copy succeeds.
             IO.Directory.Delete(gs_RestorePath, True)
 
@@ -331,8 +339,8 @@ Public Class frmMain
 
     ''' <summary>
     ''' Backs up to the stored BackupPath. When that folder does not exist, the user may pick one;
-    ''' it is saved to SystemSettingsChild and BasCommon before the backup runs. Returns False when
-    ''' no folder is picked.
+    ''' it is saved to SystemSettingsChild and BasCommon before the backup runs. Returns True once
+    ''' the backup has run, and False when no folder is picked.
     ''' </summary>
     Private Function wp_Backup() As Boolean
         Try
@@ -357,6 +365,7 @@ Public Class frmMain
                         clsDataStore.Access.UpdateStatement(SQLstring)
                         BasCommon.BackupPath = BPath
                         Call wp_Backup(BPath)
+                        Return True
                     Else
                         MsgBox("Please set the Backup Path.", MsgBoxStyle.Exclamation, "Invalid Folder Selection")
                         Return False
@@ -535,9 +544,11 @@ Public Class frmMain
                 Application.Exit()
             End If
         Catch Ex As Exception
-            ' Stops the check after a failure so the same error is not shown every five minutes.
+            ' Stops the check while the error is shown, so no further ticks queue meanwhile, and
+            ' starts it again after.
             tmrlogout.Enabled = False
             MsgBox(Ex.Message, MsgBoxStyle.Critical, "Xplore")
+            tmrlogout.Enabled = True
         End Try
     End Sub
 
