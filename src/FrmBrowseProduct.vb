@@ -114,6 +114,7 @@ Public Class frmBrowseProduct
 
             lblProductName.Text = ""
 
+            lblOutofStock.Visible = False
 
         Catch ex As Exception
 
@@ -319,16 +320,17 @@ Public Class frmBrowseProduct
 
 
             ' The 460x460 main image uses the first non-empty of proImage1, proImage2 and
-            ' proImage3. When all are empty, it falls back to the placeholder.
-            If wp_ProImage1 <> "" Then
+            ' proImage3. When all are empty, or no folder was found, it falls back to the
+            ' placeholder.
+            If wp_ProImage1 <> "" And wp_FolderPath <> "" Then
 
                 picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage1
 
-            ElseIf wp_ProImage1 = "" And wp_ProImage2 <> "" Then
+            ElseIf wp_ProImage1 = "" And wp_ProImage2 <> "" And wp_FolderPath <> "" Then
 
                 picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage2
 
-            ElseIf wp_ProImage1 = "" And wp_ProImage2 = "" And wp_ProImage3 <> "" Then
+            ElseIf wp_ProImage1 = "" And wp_ProImage2 = "" And wp_ProImage3 <> "" And wp_FolderPath <> "" Then
 
                 picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage3
             Else

@@ -159,7 +159,7 @@ Public Class frmAMCExpired
             lopro.UseShellExecute = True
             lopro.WindowStyle = ProcessWindowStyle.Maximized
             loProcess.StartInfo = lopro
-            Process.Start(lopro)
+            Process.Start(lopro)?.Dispose()
             loProcess.Dispose()
             lopro = Nothing
         Catch ex As Exception

@@ -94,7 +94,7 @@ Public Class frmBrowseCategory
             lProcessStartInfo.UseShellExecute = True
             lProcessStartInfo.WindowStyle = ProcessWindowStyle.Maximized
             lProcess.StartInfo = lProcessStartInfo
-            Process.Start(lProcessStartInfo)
+            Process.Start(lProcessStartInfo)?.Dispose()
             lProcess.Dispose()
             lProcessStartInfo = Nothing
 

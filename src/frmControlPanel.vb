@@ -327,13 +327,13 @@ Public Class frmControlPanel
                     If wf_IsImageFile(lc_FileName) And Not ow_DMSFile.wf_CheckFileExists(lc_FileNamewithExt) Then
                         lc_sql = "UPDATE SystemSettingsChild SET [sscText1] ='" & Replace(lc_FileNamewithExt, "'", "''") & "' WHERE sspID = " & 4
                         clsDataStore.Access.UpdateStatement(lc_sql)
+                        picScrImage1.ImageLocation = lc_FileName
+                        ow_DMSFile.ChangeFile(lc_FileName)
+                        ow_DMSFile.Save("Branding", 4)
+                        ow_DMSFile = Nothing
+                        ow_DMSFile = New ClsDMSFile
+                        ow_DMSFile.RetrieveFile(lc_FileNamewithExt, "Branding", 4)
                     End If
-                    picScrImage1.ImageLocation = lc_FileName
-                    ow_DMSFile.ChangeFile(lc_FileName)
-                    ow_DMSFile.Save("Branding", 4)
-                    ow_DMSFile = Nothing
-                    ow_DMSFile = New ClsDMSFile
-                    ow_DMSFile.RetrieveFile(lc_FileNamewithExt, "Branding", 4)
                 Else
                     MsgBox("Invalid File Format" & vbCrLf & "Please Select Valid Image File", MsgBoxStyle.Critical, "Xplore")
                 End If

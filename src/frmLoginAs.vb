@@ -89,7 +89,7 @@ Public Class frmLoginAs
             objProcessInfo.UseShellExecute = True
             objProcessInfo.WindowStyle = ProcessWindowStyle.Maximized
             objProcess.StartInfo = objProcessInfo
-            Process.Start(objProcessInfo)
+            Process.Start(objProcessInfo)?.Dispose()
             objProcess.Dispose()
             objProcessInfo = Nothing
         Catch ex As Exception
@@ -121,8 +121,9 @@ Public Class frmLoginAs
 
     Private Sub frmLoginAs_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The form has no border of its own, so this paints a gray outline on every repaint.
-        Dim myPen As New Pen(Color.Gray, 2)
-        e.Graphics.DrawRectangle(myPen, 0, 0, Me.Width, Me.Height)
+        Using myPen As New Pen(Color.Gray, 2)
+            e.Graphics.DrawRectangle(myPen, 0, 0, Me.Width, Me.Height)
+        End Using
     End Sub
 
 End Class

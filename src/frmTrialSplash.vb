@@ -31,7 +31,7 @@ Public Class frmTrialSplash
             startInfo.WindowStyle = ProcessWindowStyle.Maximized
 
             myProcess.StartInfo = startInfo
-            Process.Start(startInfo)
+            Process.Start(startInfo)?.Dispose()
 
 
             myProcess.Dispose()

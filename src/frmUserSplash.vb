@@ -108,8 +108,10 @@ Public Class frmUserSplash
                 If IsDBNull(strImagFilePath) Or strImagFilePath = "" Then
                     Me.BackgroundImage = My.Resources.User_Splash
                 Else
-                    ' Image.FromFile keeps the file locked while the image is in use.
-                    Me.BackgroundImage = System.Drawing.Image.FromFile(lspPath.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                    ' A copy is shown, so the file is not kept locked while the image is in use.
+                    Using lo_Image As Image = System.Drawing.Image.FromFile(lspPath.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                        Me.BackgroundImage = New Bitmap(lo_Image)
+                    End Using
                 End If
 
             End If

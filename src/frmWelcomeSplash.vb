@@ -14,8 +14,12 @@ Public Class frmWelcomeSplash
         Try
             lg_Edition = enumEdition.Corporate
 
-            ' Without the local database, startup stops here with no message and no login window.
-            If System.IO.File.Exists(ws_ApplicationPath & "\DB\Xplore.mdb") = False Then Exit Sub
+            ' Without the local database, startup stops here with a message, and the program ends.
+            If System.IO.File.Exists(ws_ApplicationPath & "\DB\Xplore.mdb") = False Then
+                MsgBox("Database connection failed" & vbNewLine & "Database File Not Found!!", MsgBoxStyle.Critical, "Xplore")
+                Application.Exit()
+                Exit Sub
+            End If
             Dim ADR_Version As New System.Version(Application.ProductVersion)
             BasCommon.gs_MajorVer = CStr(ADR_Version.Major)
             BasCommon.gs_MinorVer = CStr(ADR_Version.Minor)

@@ -313,7 +313,7 @@ Module BasCommon
             StartInfo.UseShellExecute = True
             StartInfo.WindowStyle = ProcessWindowStyle.Maximized
             OpenFileProcess.StartInfo = StartInfo
-            Process.Start(StartInfo)
+            Process.Start(StartInfo)?.Dispose()
             OpenFileProcess.Dispose()
             StartInfo = Nothing
 
