@@ -151,16 +151,13 @@ Public Class frmAMCExpired
     End Sub
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
         Try
-            Dim loProcess As New Process
             Dim lopro As ProcessStartInfo
             lopro = New ProcessStartInfo
             lopro.FileName = ProcessName
             ' Shell execute lets a web address open in the default browser.
             lopro.UseShellExecute = True
             lopro.WindowStyle = ProcessWindowStyle.Maximized
-            loProcess.StartInfo = lopro
             Process.Start(lopro)?.Dispose()
-            loProcess.Dispose()
             lopro = Nothing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, "Xplore")

@@ -84,18 +84,13 @@ Public Class frmBrowseCategory
     ''' the exit sequence in wp_Exit continues.
     ''' </summary>
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
-        Dim lProcess As System.Diagnostics.Process
         Dim lProcessStartInfo As System.Diagnostics.ProcessStartInfo
         Try
-            lProcess = New System.Diagnostics.Process
-
             lProcessStartInfo = New System.Diagnostics.ProcessStartInfo
             lProcessStartInfo.FileName = ProcessName
             lProcessStartInfo.UseShellExecute = True
             lProcessStartInfo.WindowStyle = ProcessWindowStyle.Maximized
-            lProcess.StartInfo = lProcessStartInfo
             Process.Start(lProcessStartInfo)?.Dispose()
-            lProcess.Dispose()
             lProcessStartInfo = Nothing
 
 

@@ -400,19 +400,15 @@ Public Class frmCategory
 
 
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
-        Dim ps_Start As Process
         Dim info_Start As ProcessStartInfo
         Try
-            ps_Start = New Process()
             info_Start = New ProcessStartInfo()
             info_Start.FileName = ProcessName
             ' UseShellExecute must be True so a mailto: address is handed to the shell's
             ' registered mail handler instead of being run as an executable.
             info_Start.UseShellExecute = True
             info_Start.WindowStyle = ProcessWindowStyle.Maximized
-            ps_Start.StartInfo = info_Start
             Process.Start(info_Start)?.Dispose()
-            ps_Start.Dispose()
             info_Start = Nothing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")

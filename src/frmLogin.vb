@@ -157,14 +157,11 @@ Public Class frmLogin
 
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
         Try
-            Dim myProcess As New Process
             Dim psiProcessStartInfo As New ProcessStartInfo()
             psiProcessStartInfo.FileName = ProcessName
             psiProcessStartInfo.UseShellExecute = True
             psiProcessStartInfo.WindowStyle = ProcessWindowStyle.Maximized
-            myProcess.StartInfo = psiProcessStartInfo
             Process.Start(psiProcessStartInfo)?.Dispose()
-            myProcess.Dispose()
             psiProcessStartInfo = Nothing
 
         Catch ex As Exception

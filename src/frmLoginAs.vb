@@ -81,16 +81,13 @@ Public Class frmLoginAs
 
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
         Try
-            Dim objProcess As New System.Diagnostics.Process()
             Dim objProcessInfo As New System.Diagnostics.ProcessStartInfo()
             objProcessInfo.FileName = ProcessName
             ' Shell execute is needed so that a web address opens in the default browser rather
             ' than being run as an executable.
             objProcessInfo.UseShellExecute = True
             objProcessInfo.WindowStyle = ProcessWindowStyle.Maximized
-            objProcess.StartInfo = objProcessInfo
             Process.Start(objProcessInfo)?.Dispose()
-            objProcess.Dispose()
             objProcessInfo = Nothing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")

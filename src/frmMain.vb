@@ -215,18 +215,15 @@ Public Class frmMain
 
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
         Try
-            Dim ProcessDBFolder As New Process
             Dim psi As New System.Diagnostics.ProcessStartInfo
 
             ' UseShellExecute lets a web address or document path open in its default handler.
             psi.FileName = ProcessName
             psi.UseShellExecute = True
             psi.WindowStyle = ProcessWindowStyle.Maximized
-            ProcessDBFolder.StartInfo = psi
 
             Process.Start(psi)?.Dispose()
 
-            ProcessDBFolder.Dispose()
             psi = Nothing
         Catch Ex As Exception
             MsgBox(Ex.Message, MsgBoxStyle.Critical, "Xplore")

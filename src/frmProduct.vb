@@ -533,16 +533,13 @@ Public Class frmProduct
 
     Private Sub wp_ProcessInfo(ByVal ProcessName As String)
         Try
-            Dim oProcess As New Process
             Dim oStartInfo As New ProcessStartInfo
             oStartInfo.FileName = ProcessName
             ' UseShellExecute must stay True. A mailto target is not an executable and only opens
             ' through the shell's default handler.
             oStartInfo.UseShellExecute = True
             oStartInfo.WindowStyle = ProcessWindowStyle.Maximized
-            oProcess.StartInfo = oStartInfo
             Process.Start(oStartInfo)?.Dispose()
-            oProcess.Dispose()
             oStartInfo = Nothing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")

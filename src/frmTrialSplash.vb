@@ -18,8 +18,6 @@ Public Class frmTrialSplash
 
         Try
 
-            Dim myProcess As New Process()
-
             'Start the process
 
             Dim startInfo As System.Diagnostics.ProcessStartInfo
@@ -30,11 +28,7 @@ Public Class frmTrialSplash
 
             startInfo.WindowStyle = ProcessWindowStyle.Maximized
 
-            myProcess.StartInfo = startInfo
             Process.Start(startInfo)?.Dispose()
-
-
-            myProcess.Dispose()
 
             startInfo = Nothing
 

@@ -305,16 +305,13 @@ Module BasCommon
 
         Try
 
-            Dim OpenFileProcess As New Process()
             Dim StartInfo As New ProcessStartInfo()
             StartInfo.FileName = ProcessName
             ' Shell execute lets a document path open in the program associated with its file
             ' type, not only an executable.
             StartInfo.UseShellExecute = True
             StartInfo.WindowStyle = ProcessWindowStyle.Maximized
-            OpenFileProcess.StartInfo = StartInfo
             Process.Start(StartInfo)?.Dispose()
-            OpenFileProcess.Dispose()
             StartInfo = Nothing
 
         Catch ex As Exception
