@@ -81,8 +81,7 @@ Public Class clsDataStore
                 cmdUpdateStmt.Connection = conUpdateStmt
                 ' Returns the rows-affected count from ExecuteNonQuery; statements other than
                 ' INSERT, UPDATE or DELETE give -1.
-                Dim lg_Update As Integer = cmdUpdateStmt.ExecuteNonQuery()
-                Return lg_Update
+                Return cmdUpdateStmt.ExecuteNonQuery()
             Catch ex As Exception
                 Throw ex
             Finally
@@ -101,8 +100,7 @@ Public Class clsDataStore
                 cmdDeleteStmt.CommandText = sqlQuery
                 cmdDeleteStmt.Connection = conDeleteStmt
                 ' Same count rule as UpdateStatement; zero means no row matched.
-                Dim lg_Delete As Integer = cmdDeleteStmt.ExecuteNonQuery()
-                Return lg_Delete
+                Return cmdDeleteStmt.ExecuteNonQuery()
             Catch ex As Exception
                 Throw ex
             Finally
@@ -148,7 +146,6 @@ Public Class clsDataStore
         ''' </summary>
         Public Shared Sub FillStatement(ByVal sqlQuery As String, ByRef Filltable As DataTable)
             'Arguments Returned: DataTable
-            Dim tmpTable As New DataTable
             Dim conFillStmt As DbConnection = wf_DBProvider.CreateConnection
             Dim adapFillStmt As DbDataAdapter = wf_DBProvider.CreateDataAdapter
             Dim cmdFillStmt As DbCommand = wf_DBProvider.CreateCommand
@@ -174,7 +171,6 @@ Public Class clsDataStore
         ''' </summary>
         Public Shared Sub FillStatement_Temp(ByVal sqlQuery As String, ByRef Filltable As DataTable)
             'Arguments Returned: DataTable
-            Dim tmpTable As New DataTable
             Dim conFillStmt As DbConnection = wf_DBProvider.CreateConnection
             Dim adapFillStmt As DbDataAdapter = wf_DBProvider.CreateDataAdapter
             Dim cmdFillStmt As DbCommand = wf_DBProvider.CreateCommand
@@ -428,8 +424,7 @@ Public Class clsDataStore
                     End If
                     cmdUpdateStmt.CommandText = sqlQuery
                     cmdUpdateStmt.Connection = oConnection
-                    Dim lg_Update As Integer = cmdUpdateStmt.ExecuteNonQuery()
-                    Return lg_Update
+                    Return cmdUpdateStmt.ExecuteNonQuery()
                 Catch ex As Exception
                     Throw ex
                 Finally
@@ -461,8 +456,7 @@ Public Class clsDataStore
                     End If
                     cmdDeleteStmt.CommandText = sqlQuery
                     cmdDeleteStmt.Connection = oConnection
-                    Dim lg_Delete As Integer = cmdDeleteStmt.ExecuteNonQuery()
-                    Return lg_Delete
+                    Return cmdDeleteStmt.ExecuteNonQuery()
                 Catch ex As Exception
                     Throw ex
                 Finally

@@ -28,8 +28,6 @@ Public Class frmCategory
         '   Returns         :   True if Input fields are proper else false
         '   Date            :   08-March-2011
         '-----------------------------------------------------------------------
-        Dim lw_Id As Long
-        Dim ls_Encrypt As String = ""
         Try
             Dim ls_CatName As String
             wf_Isvalid = True

@@ -124,7 +124,6 @@ Public Class frmLogin
 #End Region
 
     Public Function wf_Isvalid() As Boolean
-        Dim ls_Message As String = ""
         Try
             wf_Isvalid = True
             If Trim(txtPassword.Text) = "" Then wf_Isvalid = False
@@ -142,8 +141,6 @@ Public Class frmLogin
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
-        Finally
-            ls_Message = Nothing
         End Try
     End Function
 

@@ -70,8 +70,7 @@ Public Class frmLoginAs
             ' The exit page opens only for licence types 0 and 1, and before Application.Exit: a
             ' message box shown after it would take the quit on Mono.
             If lg_LicenseType = 0 Or lg_LicenseType = 1 Then
-                Dim URLcis As String = "http://www.vendor.example/Xplore/index.htm" + gs_ExitURL
-                Call wp_ProcessInfo(URLcis)
+                Call wp_ProcessInfo("http://www.vendor.example/Xplore/index.htm" + gs_ExitURL)
             End If
             Application.Exit()
         Catch ex As Exception

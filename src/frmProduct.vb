@@ -79,7 +79,6 @@ Public Class frmProduct
 #Region "Add/Edit/Delete Product Information"
 
     Private Sub wp_Add() Implements IMaster.wp_Add
-        Dim lw_ProductID As Long
         Dim sw_PrictureFile1 As String = ""
         Dim sw_PrictureFile2 As String = ""
         Dim sw_PrictureFile3 As String = ""
@@ -89,11 +88,9 @@ Public Class frmProduct
         Dim sw_ProName As String = ""
         Dim sw_ProCode As String = ""
         Dim sw_ProDescription As String = ""
-        Dim sw_PrictureFile As String = ""
         Dim dc_Price As Decimal = 0
         Dim dc_SPrice As Decimal = 0
         Dim lw_CatID As Integer = 0
-        Dim sw_SQL As String
         Try
 
             If txtProName.Text <> "" Then
@@ -235,7 +232,6 @@ Public Class frmProduct
     End Sub
 
     Private Sub wp_Edit() Implements IMaster.wp_Edit
-        Dim lw_ProductID As Long
         Dim sw_PrictureFile1 As String = ""
         Dim sw_PrictureFile2 As String = ""
         Dim sw_PrictureFile3 As String = ""
@@ -245,13 +241,10 @@ Public Class frmProduct
         Dim sw_ProName As String = ""
         Dim sw_ProCode As String = ""
         Dim sw_ProDescription As String = ""
-        Dim sw_PrictureFile As String = ""
 
         Dim dc_Price As Decimal = 0
         Dim dc_SPrice As Decimal = 0
         Dim lw_CatID As Integer = 0
-        Dim lw_Cnt As Integer
-        Dim sw_SQL As String
 
         Try
             If txtProName.Text <> "" Then

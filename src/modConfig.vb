@@ -85,14 +85,7 @@ Module BasCommon
     ''' Brien". Double quotes and brackets pass through unchanged.
     ''' </summary>
     Public Function ReplaceSpecialChr(ByVal Value1 As String) As String
-        Dim lo_Value1 As Object
-
-        lo_Value1 = ""
-
-        lo_Value1 = Value1
-        lo_Value1 = lo_Value1.Replace("'", " ")
-
-        Return lo_Value1
+        Return Value1.Replace("'", " ")
     End Function
 
     Public Sub wp_EditionINISettings()
