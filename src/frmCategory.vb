@@ -20,7 +20,7 @@ Public Class frmCategory
     ''' Must match the designer text of txtSCatName, which also starts with two spaces, so the
     ''' placeholder looks the same after a reset.
     ''' </summary>
-    Private sw_SearchText As Object = Space(2) & "Search Category Name"
+    Private sw_SearchText As String = Space(2) & "Search Category Name"
     Private Function wf_Isvalid() As Boolean Implements IMaster.wf_Isvalid
         '-----------------------------------------------------------------------
         '   Purpose         :   Function to check field validations
@@ -110,7 +110,7 @@ Public Class frmCategory
             txtCatName.Text = ""
             ' Restores the search placeholder. Tag 0 means the placeholder is showing. The first
             ' focus clears it and sets Tag to 1.
-            txtSCatName.Text = CStr(sw_SearchText)
+            txtSCatName.Text = sw_SearchText
             txtSCatName.Tag = 0
             txtSCatName.Font = New Font(txtSCatName.Font, FontStyle.Italic)
             txtSCatName.ForeColor = Color.Gray
@@ -258,7 +258,7 @@ Public Class frmCategory
                 ' whole.
                 txtCatName.Text = CStr(IIf(IsDBNull(Dt_Retrieve.Rows(0).Item("catName")), "", Dt_Retrieve.Rows(0).Item("catName")))
                 If txtCatName.Text.Length > 20 Then
-                    lblDisplay.Text = CStr(Mid(CStr(Dt_Retrieve.Rows(0).Item("catName")), 1, 15))
+                    lblDisplay.Text = Mid(CStr(Dt_Retrieve.Rows(0).Item("catName")), 1, 15)
                     lblDisplay.Text = lblDisplay.Text & "..."
                 Else
                     lblDisplay.Text = CStr(Dt_Retrieve.Rows(0).Item("catName"))
@@ -618,7 +618,7 @@ Public Class frmCategory
             ' Same query as wp_Fill, followed by the same placeholder reset as wp_Clear.
             ls_SQL = " SELECT CatID as [Cat ID],catName as [Category] FROM Category  ORDER BY CatName"
             grdCategory.DataSource = clsDataStore.Access.FillStatement(ls_SQL)
-            txtSCatName.Text = CStr(sw_SearchText)
+            txtSCatName.Text = sw_SearchText
             txtSCatName.Tag = 0
             txtSCatName.Font = New Font(txtSCatName.Font, FontStyle.Italic)
             txtSCatName.ForeColor = Color.Gray
@@ -670,7 +670,7 @@ Public Class frmCategory
             ' Cancelling the dialog leaves FileName empty, so nothing changes.
             op_OpenDailog.ShowDialog()
             If Not op_OpenDailog.FileName = "" Then
-                ls_FileName = op_OpenDailog.FileName.ToString
+                ls_FileName = op_OpenDailog.FileName
                 If wf_IsImageFile(ls_FileName) Then
                     ' ImageLocation keeps the full chosen path. wp_Add and wp_Edit store only its
                     ' file name, and the file itself goes through ow_DMSFile.

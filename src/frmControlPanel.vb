@@ -322,7 +322,7 @@ Public Class frmControlPanel
                 OpenFileDialog.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
                 OpenFileDialog.ShowDialog()
                 If OpenFileDialog.FileName <> "" Then
-                    lc_FileName = OpenFileDialog.FileName.ToString
+                    lc_FileName = OpenFileDialog.FileName
                     lc_FileNamewithExt = Path.GetFileName(lc_FileName)
                     If wf_IsImageFile(lc_FileName) And Not ow_DMSFile.wf_CheckFileExists(lc_FileNamewithExt) Then
                         lc_sql = "UPDATE SystemSettingsChild SET [sscText1] ='" & Replace(lc_FileNamewithExt, "'", "''") & "' WHERE sspID = " & 4

@@ -23,7 +23,7 @@ Public Class frmProduct
     ''' <summary>
     ''' This matches the designer's initial search text, including the two leading spaces.
     ''' </summary>
-    Private sw_SearchText As Object = Space(2) & "Search Product Name"
+    Private sw_SearchText As String = Space(2) & "Search Product Name"
 #End Region
 
 #Region "Controls Validation"
@@ -184,7 +184,7 @@ Public Class frmProduct
             chkOutOfStock.Checked = False
             chkIsActive.Checked = True
 
-            txtSProName.Text = CStr(sw_SearchText)
+            txtSProName.Text = sw_SearchText
             txtSProName.Tag = 0
             txtSProName.Font = New Font(txtSProName.Font, FontStyle.Italic)
             txtSProName.ForeColor = Color.Gray
@@ -691,7 +691,7 @@ Public Class frmProduct
                      " ORDER BY ProName"
             grdProduct.DataSource = clsDataStore.Access.FillStatement(sw_SQL)
 
-            txtSProName.Text = CStr(sw_SearchText)
+            txtSProName.Text = sw_SearchText
             txtSProName.Tag = 0
             txtSProName.Font = New Font(txtSProName.Font, FontStyle.Italic)
             txtSProName.ForeColor = Color.Gray
@@ -748,7 +748,7 @@ Public Class frmProduct
             obj_OpenFile.ShowDialog()
             ' Cancelling the dialog leaves FileName empty, so the current picture stays as it is.
             If obj_OpenFile.FileName <> "" Then
-                sw_File = obj_OpenFile.FileName.ToString
+                sw_File = obj_OpenFile.FileName
                 If wf_IsImageFile(sw_File) = True Then
                     picPromage1.ImageLocation = sw_File
                     ow_DMSFile1.ChangeFile(sw_File)
@@ -864,7 +864,7 @@ Public Class frmProduct
             obj_OpenFile.Filter = "Image Files (*.png *.jpg *.bmp) |*.png; *.jpg; *.bmp|All Files(*.*) |*.*"
             obj_OpenFile.ShowDialog()
             If obj_OpenFile.FileName <> "" Then
-                sw_File = obj_OpenFile.FileName.ToString
+                sw_File = obj_OpenFile.FileName
                 If wf_IsImageFile(sw_File) = True Then
                     picPromage2.ImageLocation = sw_File
                     ow_DMSFile2.ChangeFile(sw_File)
@@ -888,7 +888,7 @@ Public Class frmProduct
             obj_OpenFile.Filter = "Image Files (*.png *.jpg *.bmp) |*.png; *.jpg; *.bmp|All Files(*.*) |*.*"
             obj_OpenFile.ShowDialog()
             If obj_OpenFile.FileName <> "" Then
-                sw_File = obj_OpenFile.FileName.ToString
+                sw_File = obj_OpenFile.FileName
                 If wf_IsImageFile(sw_File) = True Then
                     picPromage3.ImageLocation = sw_File
                     ow_DMSFile3.ChangeFile(sw_File)

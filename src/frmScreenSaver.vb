@@ -148,7 +148,7 @@ Public Class frmScreenSaver
             lOFD_UpdateImage.ShowDialog()
             ' Cancelling the dialog leaves FileName empty, so nothing is changed.
             If lOFD_UpdateImage.FileName <> "" Then
-                ls_FilePath = lOFD_UpdateImage.FileName.ToString
+                ls_FilePath = lOFD_UpdateImage.FileName
                 ' Only the bare file name is stored in the table and checked for duplicates; the
                 ' full path is used for loading and saving.
                 ls_FileName = System.IO.Path.GetFileName(ls_FilePath)
@@ -200,7 +200,7 @@ Public Class frmScreenSaver
             lOFD_UpdateImage.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
             lOFD_UpdateImage.ShowDialog()
             If lOFD_UpdateImage.FileName <> "" Then
-                ls_FilePath = lOFD_UpdateImage.FileName.ToString
+                ls_FilePath = lOFD_UpdateImage.FileName
                 ls_FileName = System.IO.Path.GetFileName(ls_FilePath)
                 If wf_IsImageFile(ls_FilePath) = True And Not (ow_DMSFile2.wf_CheckFileExists(ls_FileName)) Then
                     ' In slots 2 to 5 the picture changes before the row is written, so it shows
@@ -237,7 +237,7 @@ Public Class frmScreenSaver
             lOFD_UpdateImage.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
             lOFD_UpdateImage.ShowDialog()
             If lOFD_UpdateImage.FileName <> "" Then
-                ls_FilePath = lOFD_UpdateImage.FileName.ToString
+                ls_FilePath = lOFD_UpdateImage.FileName
                 ls_FileName = System.IO.Path.GetFileName(ls_FilePath)
                 If wf_IsImageFile(ls_FilePath) = True And Not (ow_DMSFile3.wf_CheckFileExists(ls_FileName)) Then
                     picScrImage3.ImageLocation = ls_FilePath
@@ -272,7 +272,7 @@ Public Class frmScreenSaver
             lOFD_UpdateImage.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
             lOFD_UpdateImage.ShowDialog()
             If lOFD_UpdateImage.FileName <> "" Then
-                ls_FilePath = lOFD_UpdateImage.FileName.ToString
+                ls_FilePath = lOFD_UpdateImage.FileName
                 ls_FileName = System.IO.Path.GetFileName(ls_FilePath)
                 If wf_IsImageFile(ls_FilePath) = True And Not (ow_DMSFile4.wf_CheckFileExists(ls_FileName)) Then
                     picScrImage4.ImageLocation = ls_FilePath
@@ -306,7 +306,7 @@ Public Class frmScreenSaver
             lOFD_UpdateImage.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
             lOFD_UpdateImage.ShowDialog()
             If lOFD_UpdateImage.FileName <> "" Then
-                ls_FilePath = lOFD_UpdateImage.FileName.ToString
+                ls_FilePath = lOFD_UpdateImage.FileName
                 ls_FileName = System.IO.Path.GetFileName(ls_FilePath)
                 If wf_IsImageFile(ls_FilePath) = True And Not (ow_DMSFile5.wf_CheckFileExists(ls_FileName)) Then
                     picScrImage5.ImageLocation = ls_FilePath
