@@ -42,7 +42,7 @@ Partial Public Class ClsDMSFile
             Throw ex
         End Try
     End Function
-    'Save Attchments
+    'Save Attachments
     Public Sub Save(ByVal ModuleName As String, ByVal ID As Long)
         Try
             If ModuleName <> "" And ID <> 0 Then
@@ -64,11 +64,11 @@ Partial Public Class ClsDMSFile
     End Sub
     Private Sub wp_DeleteDMS()
         Try
-            Dim ls_FileCount As Long
+            Dim ll_FileCount As Long
             If (System.IO.File.Exists(ws_OldFilePath)) = True Then
                 System.IO.File.Delete(ws_OldFilePath)
-                ls_FileCount = System.IO.Directory.GetFiles(ws_FolderPath).Length ' get number of files in directory
-                If ls_FileCount <= 0 Then
+                ll_FileCount = System.IO.Directory.GetFiles(ws_FolderPath).Length ' get number of files in directory
+                If ll_FileCount <= 0 Then
                     ' GetFiles counts only files, so a remaining subfolder makes this
                     ' non-recursive Delete throw.
                     System.IO.Directory.Delete(ws_FolderPath)
@@ -82,9 +82,9 @@ Partial Public Class ClsDMSFile
     Private Sub wp_DMS()
         Try
             If ws_FolderPath <> "" Then
-                If wp_CheckDirectory() = False Then wp_CreateDirectory()
+                If wf_CheckDirectory() = False Then wp_CreateDirectory()
                 If ws_FolderPath <> "" Then
-                    wp_CopyFlie()
+                    wp_CopyFile()
                 End If
             End If
         Catch ex As Exception
@@ -92,7 +92,7 @@ Partial Public Class ClsDMSFile
         End Try
     End Sub
     ' Check folder exist or not
-    Private Function wp_CheckDirectory() As Boolean
+    Private Function wf_CheckDirectory() As Boolean
         Try
             If (System.IO.Directory.Exists(ws_FolderPath)) Then
                 Return True
@@ -108,7 +108,7 @@ Partial Public Class ClsDMSFile
         Utility.wp_CreateDirectory(ws_FolderPath)
     End Sub
     'Copy a file 
-    Private Sub wp_CopyFlie()
+    Private Sub wp_CopyFile()
         Try
             Dim larr_FileName() As String
             Dim li_UpperBound As Integer

@@ -56,8 +56,8 @@ Public Class clsDataStore
                 ' widened to Long, so an identity above 2,147,483,647 throws OverflowException,
                 ' and a DBNull result, where no identity was generated, throws
                 ' InvalidCastException.
-                Dim bookmark As Integer = cmdInsertStmt.ExecuteScalar()
-                Return bookmark
+                Dim li_Identity As Integer = cmdInsertStmt.ExecuteScalar()
+                Return li_Identity
             Catch ex As Exception
                 Throw ex
             Finally
@@ -205,8 +205,8 @@ Public Class clsDataStore
                 cmdCanDeleteStatements.Connection = conCanDeleteStatements
                 For Each sqlQuery As String In colsqlQueries
                     cmdCanDeleteStatements.CommandText = sqlQuery
-                    Dim bookmark As Integer = cmdCanDeleteStatements.ExecuteScalar
-                    If bookmark > 0 Then Return False
+                    Dim li_Count As Integer = cmdCanDeleteStatements.ExecuteScalar
+                    If li_Count > 0 Then Return False
                 Next sqlQuery
                 Return True
             Catch ex As Exception
@@ -223,22 +223,22 @@ Public Class clsDataStore
         ''' DBNull.Value when the first column is null, so callers test for both before converting.
         ''' </summary>
         Public Shared Function GetSingleValue(ByVal sqlQuery As String, ByVal ParamArray ParameterValues() As Object) As Object
-            Dim conGetSigleValue As DbConnection = wf_DBProvider.CreateConnection
-            Dim cmdGetSigleValue As DbCommand = wf_DBProvider.CreateCommand
+            Dim conGetSingleValue As DbConnection = wf_DBProvider.CreateConnection
+            Dim cmdGetSingleValue As DbCommand = wf_DBProvider.CreateCommand
             Try
-                conGetSigleValue.ConnectionString = wf_connection()
-                conGetSigleValue.Open()
-                cmdGetSigleValue.CommandText = sqlQuery
-                wp_AddParameters(cmdGetSigleValue, ParameterValues)
-                cmdGetSigleValue.Connection = conGetSigleValue
-                Return cmdGetSigleValue.ExecuteScalar
+                conGetSingleValue.ConnectionString = wf_connection()
+                conGetSingleValue.Open()
+                cmdGetSingleValue.CommandText = sqlQuery
+                wp_AddParameters(cmdGetSingleValue, ParameterValues)
+                cmdGetSingleValue.Connection = conGetSingleValue
+                Return cmdGetSingleValue.ExecuteScalar
             Catch ex As Exception
                 Throw ex
             Finally
-                conGetSigleValue.Close()
-                conGetSigleValue.Dispose()
-                cmdGetSigleValue.Dispose()
-                conGetSigleValue = Nothing
+                conGetSingleValue.Close()
+                conGetSingleValue.Dispose()
+                cmdGetSingleValue.Dispose()
+                conGetSingleValue = Nothing
             End Try
         End Function
 
@@ -389,8 +389,8 @@ Public Class clsDataStore
                     cmdInsertStmt.ExecuteNonQuery()
                     'For Insert 
                     cmdInsertStmt.CommandText = "SELECT @@IDENTITY"
-                    Dim bookmark As Integer = cmdInsertStmt.ExecuteScalar()
-                    Return bookmark
+                    Dim li_Identity As Integer = cmdInsertStmt.ExecuteScalar()
+                    Return li_Identity
                 Catch ex As Exception
                     Throw ex
                 Finally
@@ -565,10 +565,10 @@ Public Class clsDataStore
                     cmdCanDeleteStatements.Connection = oConnection
                     For Each sqlQuery As String In colsqlQueries
                         cmdCanDeleteStatements.CommandText = sqlQuery
-                        Dim bookmark As Integer = cmdCanDeleteStatements.ExecuteScalar
+                        Dim li_Count As Integer = cmdCanDeleteStatements.ExecuteScalar
                         ' Returning from inside the loop still runs Finally, so a stand-alone
                         ' connection is closed on the early False too.
-                        If bookmark > 0 Then Return False
+                        If li_Count > 0 Then Return False
                     Next sqlQuery
                     Return True
                 Catch ex As Exception
@@ -591,7 +591,7 @@ Public Class clsDataStore
             Public Function GetSingleValue(ByVal sqlQuery As String) As Object
 
                 Dim bo_CloseConnection As Boolean = False
-                Dim cmdCanDeleteStatements As DbCommand = wf_DBProvider.CreateCommand
+                Dim cmdGetSingleValue As DbCommand = wf_DBProvider.CreateCommand
                 Try
                     If IsNothing(oConnection) Then 'standalone command
                         bo_CloseConnection = True
@@ -599,12 +599,12 @@ Public Class clsDataStore
                         oConnection.ConnectionString = wf_connection()
                         oConnection.Open()
                     Else ' command executed within a transaction context
-                        cmdCanDeleteStatements.Transaction = oTransaction
+                        cmdGetSingleValue.Transaction = oTransaction
                     End If
-                    cmdCanDeleteStatements.CommandText = sqlQuery
-                    cmdCanDeleteStatements.Connection = oConnection
+                    cmdGetSingleValue.CommandText = sqlQuery
+                    cmdGetSingleValue.Connection = oConnection
                     ' The scalar is read before Finally closes a stand-alone connection.
-                    Return cmdCanDeleteStatements.ExecuteScalar
+                    Return cmdGetSingleValue.ExecuteScalar
                 Catch ex As Exception
                     Throw ex
                 Finally
@@ -613,7 +613,7 @@ Public Class clsDataStore
                         oConnection.Dispose()
                         oConnection = Nothing
                     End If
-                    cmdCanDeleteStatements.Dispose()
+                    cmdGetSingleValue.Dispose()
                 End Try
             End Function
             '*******************************************************
