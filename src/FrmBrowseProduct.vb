@@ -127,12 +127,12 @@ Public Class frmBrowseProduct
 
     Private Sub wp_Fill()
         Try
-            Dim wp_Sql As String = " SELECT proID,proName,proCode,proDescription,proPrice,proSpPrice,catID,proOutOfStock," & _
+            Dim ls_Sql As String = " SELECT proID,proName,proCode,proDescription,proPrice,proSpPrice,catID,proOutOfStock," & _
                                    " proImage1,proImage2,proImage3 FROM Product WHERE CatID=" & wl_CatID & _
                                    " and proIsActive=" & ClsValueParser.BooleanValue(True) & _
                                    " ORDER BY proID asc"
 
-            odt_Product = clsDataStore.Access.FillStatement(wp_Sql)
+            odt_Product = clsDataStore.Access.FillStatement(ls_Sql)
             ' This holds the last valid row index, not the count. An empty result gives -1, and
             ' Load then skips wp_FillImageNext.
             wl_TotalRows = odt_Product.Rows.Count - 1
@@ -176,11 +176,11 @@ Public Class frmBrowseProduct
 
     Private Sub wp_Retrieve()
 
-        Dim wp_ProImage1 As String = ""
-        Dim wp_ProImage2 As String = ""
-        Dim wp_ProImage3 As String = ""
-        Dim wp_ProName As String = ""
-        Dim wp_FolderPath As String = ""
+        Dim ls_ProImage1 As String = ""
+        Dim ls_ProImage2 As String = ""
+        Dim ls_ProImage3 As String = ""
+        Dim ls_ProName As String = ""
+        Dim ls_FolderPath As String = ""
         Dim wd_ProPrice As Double
         Dim wd_ProDiscount As Double
 
@@ -190,20 +190,20 @@ Public Class frmBrowseProduct
 
         Dim wl_Pos As Long = wl_ProCounter
 
-        Dim wp_OutOfStock As Boolean = False
+        Dim lb_OutOfStock As Boolean = False
 
         Try
 
-            wp_ProName = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("ProName")), "", odt_Product.Rows(wl_Pos)("ProName"))
+            ls_ProName = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("ProName")), "", odt_Product.Rows(wl_Pos)("ProName"))
 
 
             ' A row with an empty or null name skips the name, price, stock and folder lookup. The
             ' folder path stays empty, so the thumbnails for proImage2 and proImage3 keep the
             ' placeholder.
-            If wp_ProName <> "" Then
+            If ls_ProName <> "" Then
 
-                lblProName.Text = wp_ProName
-                lblProductName.Text = wp_ProName
+                lblProName.Text = ls_ProName
+                lblProductName.Text = ls_ProName
 
                 wl_ProID = CType(odt_Product.Rows(wl_Pos)("proID"), Long)
                 lblProCode.Text = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("ProCode")), "", odt_Product.Rows(wl_Pos)("ProCode"))
@@ -238,9 +238,9 @@ Public Class frmBrowseProduct
                 ' is moved after the text is set so it sits 10 px to the right of the price.
                 lblProStrkoutPrice.Left = lblProPrice.Left + lblProPrice.Width + 10
 
-                wp_OutOfStock = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proOutOfStock")), False, odt_Product.Rows(wl_Pos)("proOutOfStock"))
+                lb_OutOfStock = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proOutOfStock")), False, odt_Product.Rows(wl_Pos)("proOutOfStock"))
 
-                If wp_OutOfStock = False Then
+                If lb_OutOfStock = False Then
 
                     lblOutofStock.Visible = False
 
@@ -253,13 +253,13 @@ Public Class frmBrowseProduct
 
                 ' The folder is looked up per product ID. An empty result leaves the placeholder
                 ' image in each thumbnail.
-                wp_FolderPath = wo_DMSFile.FetchDMSPath("Product", wl_ProID)
+                ls_FolderPath = wo_DMSFile.FetchDMSPath("Product", wl_ProID)
 
-                wp_ProImage1 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage1")), "", odt_Product.Rows(wl_Pos)("proImage1"))
+                ls_ProImage1 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage1")), "", odt_Product.Rows(wl_Pos)("proImage1"))
 
                 ' Thumbnails picProImage2 to picProImage4 map to proImage1 to proImage3. A
                 ' thumbnail is hidden when its column is empty.
-                If wp_ProImage1 <> "" Then
+                If ls_ProImage1 <> "" Then
 
                     picProImage1.Visible = True
                     picProImage1.Image = My.Resources.No_Image1
@@ -267,9 +267,9 @@ Public Class frmBrowseProduct
                     picProImage2.Visible = True
                     picProImage2.Image = My.Resources.No_Image1
 
-                    If wp_FolderPath <> "" Then
+                    If ls_FolderPath <> "" Then
 
-                        picProImage2.ImageLocation = wp_FolderPath & "\" & wp_ProImage1
+                        picProImage2.ImageLocation = ls_FolderPath & "\" & ls_ProImage1
                     End If
                 Else
 
@@ -281,16 +281,16 @@ Public Class frmBrowseProduct
             End If
 
 
-            wp_ProImage2 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage2")), "", odt_Product.Rows(wl_Pos)("proImage2"))
+            ls_ProImage2 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage2")), "", odt_Product.Rows(wl_Pos)("proImage2"))
 
-            If wp_ProImage2 <> "" Then
+            If ls_ProImage2 <> "" Then
 
                 picProImage3.Visible = True
                 picProImage3.Image = My.Resources.No_Image1
 
-                If wp_FolderPath <> "" Then
+                If ls_FolderPath <> "" Then
 
-                    picProImage3.ImageLocation = wp_FolderPath & "\" & wp_ProImage2
+                    picProImage3.ImageLocation = ls_FolderPath & "\" & ls_ProImage2
                 End If
             Else
 
@@ -299,16 +299,16 @@ Public Class frmBrowseProduct
             End If
 
 
-            wp_ProImage3 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage3")), "", odt_Product.Rows(wl_Pos)("proImage3"))
+            ls_ProImage3 = IIf(IsDBNull(odt_Product.Rows(wl_Pos)("proImage3")), "", odt_Product.Rows(wl_Pos)("proImage3"))
 
-            If wp_ProImage3 <> "" Then
+            If ls_ProImage3 <> "" Then
 
                 picProImage4.Visible = True
                 picProImage4.Image = My.Resources.No_Image1
 
-                If wp_FolderPath <> "" Then
+                If ls_FolderPath <> "" Then
 
-                    picProImage4.ImageLocation = wp_FolderPath & "\" & wp_ProImage3
+                    picProImage4.ImageLocation = ls_FolderPath & "\" & ls_ProImage3
 
                 End If
 
@@ -322,17 +322,17 @@ Public Class frmBrowseProduct
             ' The 460x460 main image uses the first non-empty of proImage1, proImage2 and
             ' proImage3. When all are empty, or no folder was found, it falls back to the
             ' placeholder.
-            If wp_ProImage1 <> "" And wp_FolderPath <> "" Then
+            If ls_ProImage1 <> "" And ls_FolderPath <> "" Then
 
-                picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage1
+                picProImage1.ImageLocation = ls_FolderPath & "\" & ls_ProImage1
 
-            ElseIf wp_ProImage1 = "" And wp_ProImage2 <> "" And wp_FolderPath <> "" Then
+            ElseIf ls_ProImage1 = "" And ls_ProImage2 <> "" And ls_FolderPath <> "" Then
 
-                picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage2
+                picProImage1.ImageLocation = ls_FolderPath & "\" & ls_ProImage2
 
-            ElseIf wp_ProImage1 = "" And wp_ProImage2 = "" And wp_ProImage3 <> "" And wp_FolderPath <> "" Then
+            ElseIf ls_ProImage1 = "" And ls_ProImage2 = "" And ls_ProImage3 <> "" And ls_FolderPath <> "" Then
 
-                picProImage1.ImageLocation = wp_FolderPath & "\" & wp_ProImage3
+                picProImage1.ImageLocation = ls_FolderPath & "\" & ls_ProImage3
             Else
                 picProImage1.ImageLocation = ""
                 picProImage1.Image = My.Resources.No_Image1
@@ -353,11 +353,11 @@ Public Class frmBrowseProduct
 
         Finally
 
-            wp_ProName = ""
-            wp_ProImage1 = ""
-            wp_ProImage2 = ""
-            wp_ProImage3 = ""
-            wp_FolderPath = ""
+            ls_ProName = ""
+            ls_ProImage1 = ""
+            ls_ProImage2 = ""
+            ls_ProImage3 = ""
+            ls_FolderPath = ""
             wl_ProID = 0
 
 

@@ -53,7 +53,7 @@ Public Class frmBrowseCategory
     ''' </summary>
     Private Sub wp_Exit()
         Dim li_WebsiteAdr As Integer
-        Dim li_ExitNo As New Random
+        Dim lo_Random As New Random
 
         Try
             If wb_Exiting Then Exit Sub
@@ -61,7 +61,7 @@ Public Class frmBrowseCategory
             Me.Cursor = Cursors.WaitCursor
             wp_DeletesessionID()
             If lg_LicenseType = LicenseTypeValues.Trial Or lg_LicenseType = LicenseTypeValues.Demo Then
-                li_WebsiteAdr = li_ExitNo.Next(1, 4)
+                li_WebsiteAdr = lo_Random.Next(1, 4)
                 Select Case li_WebsiteAdr
                     Case 1
                         wp_ProcessInfo("http://www.vendor.example/index.htm" + gs_ExitURL)

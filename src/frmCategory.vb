@@ -661,16 +661,16 @@ Public Class frmCategory
         '   Returns         :   Nil
         '   Date            :   12-April-2011
         '-----------------------------------------------------------------------
-        Dim op_OpenDailog As OpenFileDialog
+        Dim op_OpenDialog As OpenFileDialog
         Dim ls_FileName As String
         Try
             Me.Cursor = Cursors.WaitCursor
-            op_OpenDailog = New OpenFileDialog
-            op_OpenDailog.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
+            op_OpenDialog = New OpenFileDialog
+            op_OpenDialog.Filter = "Image Files (*.png *.jpg *.jpeg *.bmp) |*.png; *.jpg; *.jpeg; *.bmp"
             ' Cancelling the dialog leaves FileName empty, so nothing changes.
-            op_OpenDailog.ShowDialog()
-            If Not op_OpenDailog.FileName = "" Then
-                ls_FileName = op_OpenDailog.FileName
+            op_OpenDialog.ShowDialog()
+            If Not op_OpenDialog.FileName = "" Then
+                ls_FileName = op_OpenDialog.FileName
                 If wf_IsImageFile(ls_FileName) Then
                     ' ImageLocation keeps the full chosen path. wp_Add and wp_Edit store only its
                     ' file name, and the file itself goes through ow_DMSFile.
@@ -682,7 +682,7 @@ Public Class frmCategory
                     MsgBox("Invalid File Format" & vbCrLf & "Please Valid Image File", MsgBoxStyle.Critical, "Xplore")
                 End If
             End If
-            op_OpenDailog.Dispose()
+            op_OpenDialog.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Xplore")
         End Try

@@ -209,20 +209,20 @@ Public Class frmControlPanel
     Private Sub btnBupVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBupVerify.Click
         '	function		: btnBupVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBupVerify.Click
         '	purpose         : call the sub which creates and deletes the directory and create the txt file 
-        Dim lc_IsExsists As Boolean
+        Dim lc_IsExists As Boolean
         Dim lc_DirBup As String
         Try
             If Directory.Exists(txtBackupPath.Text) Then
                 wp_CreateDirectory(txtBackupPath.Text & "\BkTemp")
                 wp_MkNotePadFile()
                 wp_DeleteDirectory(txtBackupPath.Text & "\BkTemp")
-                lc_IsExsists = True
+                lc_IsExists = True
                 lc_DirBup = " Backup Path ...  OK " & vbCrLf
             Else
-                lc_IsExsists = False
+                lc_IsExists = False
                 lc_DirBup = " Backup Path ...   Not OK" & vbCrLf
             End If
-            If lc_IsExsists = True Then
+            If lc_IsExists = True Then
                 MsgBox(lc_DirBup, MsgBoxStyle.Information, "Xplore")
             Else
                 MsgBox(lc_DirBup, MsgBoxStyle.Critical, "Xplore")
@@ -290,10 +290,10 @@ Public Class frmControlPanel
     Private Sub btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBupPath.Click
         '	function		: btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBupPath.Click
         '	purpose         : to browse and select backup path
-        Dim fDIalog As New FolderBrowserDialog
-        fDIalog.ShowDialog()
-        If fDIalog.SelectedPath <> "" Then
-            txtBackupPath.Text = fDIalog.SelectedPath
+        Dim fDialog As New FolderBrowserDialog
+        fDialog.ShowDialog()
+        If fDialog.SelectedPath <> "" Then
+            txtBackupPath.Text = fDialog.SelectedPath
         End If
     End Sub
     Private Sub btnCurrSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrSave.Click

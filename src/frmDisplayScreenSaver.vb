@@ -81,10 +81,10 @@ Public Class frmDisplayScreenSaver
                     ' Columns 1 to 5 are ssImage1 to ssImage5, since column 0 is SSID. Null or
                     ' empty entries are skipped, so the table ends up with 0 to 5 names in column
                     ' order.
-                    Dim ls_Emp_no As String = CType(IIf(IsDBNull(odt_ImageList.Rows(0)(ll_RowID)), "", odt_ImageList.Rows(0)(ll_RowID)), String)
-                    If ls_Emp_no <> "" Then
+                    Dim ls_ImageName As String = CType(IIf(IsDBNull(odt_ImageList.Rows(0)(ll_RowID)), "", odt_ImageList.Rows(0)(ll_RowID)), String)
+                    If ls_ImageName <> "" Then
                         lvrow = odt_ScreenSaver.NewRow()
-                        lvrow(0) = ls_Emp_no
+                        lvrow(0) = ls_ImageName
                         odt_ScreenSaver.Rows.Add(lvrow)
                     End If
                 Next

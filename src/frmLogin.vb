@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class frmLogin
     Private wl_TryCount As Integer = 0
-    Private wp_MouseDown As Boolean
+    Private wb_MouseDown As Boolean
     Private wo_StartXY As Point
     Private log_SessionID As String
 #Region "Form Event"
@@ -417,12 +417,12 @@ Public Class frmLogin
     Protected Overrides Sub OnMouseDown(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseDown(e)
         wo_StartXY = Control.MousePosition
-        wp_MouseDown = True
+        wb_MouseDown = True
     End Sub
 
     Protected Overrides Sub OnMouseMove(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseMove(e)
-        If wp_MouseDown Then
+        If wb_MouseDown Then
             Dim lx As Integer = Control.MousePosition.X - wo_StartXY.X
             Dim ly As Integer = Control.MousePosition.Y - wo_StartXY.Y
             Me.Left = Me.Left + lx
@@ -433,7 +433,7 @@ Public Class frmLogin
 
     Protected Overrides Sub OnMouseUp(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseUp(e)
-        wp_MouseDown = False
+        wb_MouseDown = False
     End Sub
 
     Private Sub lblYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

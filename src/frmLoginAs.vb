@@ -111,7 +111,7 @@ Public Class frmLoginAs
     Private Sub lblcataloglogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblcataloglogin.Click
 
     End Sub
-    Public Sub wp_DrawRectangleRectangle()
+    Public Sub wp_DrawRectangle()
 
     End Sub
 

@@ -165,7 +165,7 @@ Public Class frmMain
             ' name.
             BackupPath = BackupPath & "\" & Format(Date.Today, "MMMM/yy").Replace("/", "-")
 
-            If Not wp_CheckDirectory(BackupPath) Then
+            If Not wf_CheckDirectory(BackupPath) Then
                 wp_CreateDirectory(BackupPath)
             End If
 
@@ -177,7 +177,7 @@ Public Class frmMain
             ' The date and seconds-resolution time in the name keep backups on the same day apart.
             FileName = BackupPath & "\Xplore_Data_" & CurDate & "_" & CurTime & ".bup"
 
-            Call wp_CheckValidFileName(FileName, FileName)
+            Call wf_CheckValidFileName(FileName, FileName)
             ' wp_Restore expects Xplore.mdb and the Category/Product/ScreenSaver/Branding folders
             ' at the archive root. Keep this layout and the restore paths in step.
             objZip.AddFilesToZip(FileName, DBPath, "*.*", True, "")
@@ -200,7 +200,7 @@ Public Class frmMain
     ''' <summary>
     ''' Returns False for a folder that does not exist, and True otherwise.
     ''' </summary>
-    Private Function wp_CheckDirectory(ByVal FilePath As String) As Boolean
+    Private Function wf_CheckDirectory(ByVal FilePath As String) As Boolean
         Try
 
             If System.IO.Directory.Exists(FilePath) = False Then
@@ -230,7 +230,7 @@ Public Class frmMain
         End Try
     End Sub
 
-    Private Function wp_ShowBackupDialog() As String
+    Private Function wf_ShowBackupDialog() As String
         Dim FolderDlg As New FolderBrowserDialog
 
         FolderDlg.ShowDialog()
@@ -238,7 +238,7 @@ Public Class frmMain
         Return FolderDlg.SelectedPath
     End Function
 
-    Private Function wp_CheckValidFileName(ByVal OldFileName As String, ByRef NewFileName As String) As String
+    Private Function wf_CheckValidFileName(ByVal OldFileName As String, ByRef NewFileName As String) As String
         Dim MsgString As String = ""
         Try
             OldFileName.Replace("&", " ")
@@ -350,7 +350,7 @@ Public Class frmMain
                 If MessageBox.Show("Backup path not set." & vbCr & vbLf & _
                                    "To continue with backup please select a Backup Path" & vbCr & vbLf & vbCr & vbLf & _
                                    "Do you wish to continue ?", "Backup path not defined", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                    BPath = wp_ShowBackupDialog
+                    BPath = wf_ShowBackupDialog
                     If BPath <> "" Then
                         ' Switches the Backup setting on, so a chosen path also enables backups.
                         SQLstring = "UPDATE SystemSettingsChild  SET sscYesNo1 = " & ClsValueParser.BooleanValue(True) & "" & " WHERE sspID = " & eSystemSettingsParent.Backup

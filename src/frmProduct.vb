@@ -79,9 +79,9 @@ Public Class frmProduct
 #Region "Add/Edit/Delete Product Information"
 
     Private Sub wp_Add() Implements IMaster.wp_Add
-        Dim sw_PrictureFile1 As String = ""
-        Dim sw_PrictureFile2 As String = ""
-        Dim sw_PrictureFile3 As String = ""
+        Dim sw_PictureFile1 As String = ""
+        Dim sw_PictureFile2 As String = ""
+        Dim sw_PictureFile3 As String = ""
         Dim sw_SImage1 As String = ""
         Dim sw_SImage2 As String = ""
         Dim sw_SImage3 As String = ""
@@ -129,19 +129,19 @@ Public Class frmProduct
 
             ' ImageLocation holds the full path of the chosen or retrieved file, but only its file
             ' name goes into the column. An empty location stores an empty name.
-            sw_PrictureFile1 = picPromage1.ImageLocation
-            If sw_PrictureFile1 <> "" Then
-                sw_SImage1 = Path.GetFileName(sw_PrictureFile1).Replace("'", "''")
+            sw_PictureFile1 = picPromage1.ImageLocation
+            If sw_PictureFile1 <> "" Then
+                sw_SImage1 = Path.GetFileName(sw_PictureFile1).Replace("'", "''")
             End If
 
-            sw_PrictureFile2 = picPromage2.ImageLocation
-            If sw_PrictureFile2 <> "" Then
-                sw_SImage2 = Path.GetFileName(sw_PrictureFile2).Replace("'", "''")
+            sw_PictureFile2 = picPromage2.ImageLocation
+            If sw_PictureFile2 <> "" Then
+                sw_SImage2 = Path.GetFileName(sw_PictureFile2).Replace("'", "''")
             End If
 
-            sw_PrictureFile3 = picPromage3.ImageLocation
-            If sw_PrictureFile3 <> "" Then
-                sw_SImage3 = Path.GetFileName(sw_PrictureFile3).Replace("'", "''")
+            sw_PictureFile3 = picPromage3.ImageLocation
+            If sw_PictureFile3 <> "" Then
+                sw_SImage3 = Path.GetFileName(sw_PictureFile3).Replace("'", "''")
             End If
 
             ' InsertStatement returns the new product's ID, and it is kept in lw_ProID because the
@@ -232,9 +232,9 @@ Public Class frmProduct
     End Sub
 
     Private Sub wp_Edit() Implements IMaster.wp_Edit
-        Dim sw_PrictureFile1 As String = ""
-        Dim sw_PrictureFile2 As String = ""
-        Dim sw_PrictureFile3 As String = ""
+        Dim sw_PictureFile1 As String = ""
+        Dim sw_PictureFile2 As String = ""
+        Dim sw_PictureFile3 As String = ""
         Dim sw_SImage1 As String = ""
         Dim sw_SImage2 As String = ""
         Dim sw_SImage3 As String = ""
@@ -278,19 +278,19 @@ Public Class frmProduct
             End If
 
 
-            sw_PrictureFile1 = picPromage1.ImageLocation
-            If sw_PrictureFile1 <> "" Then
-                sw_SImage1 = Path.GetFileName(sw_PrictureFile1).Replace("'", "''")
+            sw_PictureFile1 = picPromage1.ImageLocation
+            If sw_PictureFile1 <> "" Then
+                sw_SImage1 = Path.GetFileName(sw_PictureFile1).Replace("'", "''")
             End If
 
-            sw_PrictureFile2 = picPromage2.ImageLocation
-            If sw_PrictureFile2 <> "" Then
-                sw_SImage2 = Path.GetFileName(sw_PrictureFile2).Replace("'", "''")
+            sw_PictureFile2 = picPromage2.ImageLocation
+            If sw_PictureFile2 <> "" Then
+                sw_SImage2 = Path.GetFileName(sw_PictureFile2).Replace("'", "''")
             End If
 
-            sw_PrictureFile3 = picPromage3.ImageLocation
-            If sw_PrictureFile3 <> "" Then
-                sw_SImage3 = Path.GetFileName(sw_PrictureFile3).Replace("'", "''")
+            sw_PictureFile3 = picPromage3.ImageLocation
+            If sw_PictureFile3 <> "" Then
+                sw_SImage3 = Path.GetFileName(sw_PictureFile3).Replace("'", "''")
             End If
 
             clsDataStore.Access.UpdateStatement(" UPDATE Product SET " & _

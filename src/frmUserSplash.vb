@@ -89,7 +89,7 @@ Public Class frmUserSplash
     ''' settings row with sspID 4, and an empty path falls back to the built-in image.
     ''' </summary>
     Public Sub wp_Fill()
-        Dim lspbool As ClsDMSFile = New ClsDMSFile
+        Dim lcls_DMS As ClsDMSFile = New ClsDMSFile
         Dim lspPath As String
         Dim ls_sql As String
         Dim strImagFilePath As String
@@ -103,7 +103,7 @@ Public Class frmUserSplash
                 ls_sql = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "") & "  FROM SystemSettingsChild WHERE sspID = " & 4
                 strImagFilePath = clsDataStore.Access.GetSingleValue(ls_sql)
 
-                lspPath = lspbool.RetrieveFile(strImagFilePath, "Branding", 4) 'an update should alter the location so we just return the file and replace existing files in the main folder.
+                lspPath = lcls_DMS.RetrieveFile(strImagFilePath, "Branding", 4) 'an update should alter the location so we just return the file and replace existing files in the main folder.
 
                 If IsDBNull(strImagFilePath) Or strImagFilePath = "" Then
                     Me.BackgroundImage = My.Resources.User_Splash

@@ -391,9 +391,9 @@ Module BasCommon
 
         Try
 
-            Dim gs_EntryQry As String = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "") & " FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.BackupPath & ""
+            Dim ls_EntryQry As String = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "") & " FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.BackupPath & ""
 
-            lo_Object = clsDataStore.Access.GetSingleValue(gs_EntryQry)
+            lo_Object = clsDataStore.Access.GetSingleValue(ls_EntryQry)
 
             ' A NULL setting is stored as an empty path. If the read fails, BackupPath keeps its
             ' previous value.
@@ -407,9 +407,9 @@ Module BasCommon
 
         Try
 
-            Dim gs_EntryQry As String = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "") & "  FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.ApplicationCurrency & ""
+            Dim ls_EntryQry As String = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "") & "  FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.ApplicationCurrency & ""
 
-            lo_Object = clsDataStore.Access.GetSingleValue(gs_EntryQry)
+            lo_Object = clsDataStore.Access.GetSingleValue(ls_EntryQry)
 
             ' A NULL setting is stored as an empty currency. If the read fails, Currency keeps its
             ' previous value.
