@@ -39,7 +39,7 @@ Public Class frmControlPanel
         Dim lc_BackupPath As String
         Try
             lc_BackupPath = txtBackupPath.Text
-            lc_Sql = "UPDATE SystemSettingsChild SET sscText1 = '" & Replace(lc_BackupPath, "'", "''") & "' WHERE sspID = " & 3
+            lc_Sql = "UPDATE SystemSettingsChild SET sscText1 = '" & Replace(lc_BackupPath, "'", "''") & "' WHERE sspID = " & SystemSettingPath.BackupPath
             clsDataStore.Access.UpdateStatement(lc_Sql)
             BackupPath = lc_BackupPath
             MsgBox("Backup Path Updated!", MsgBoxStyle.Information, "Xplore")
@@ -54,7 +54,7 @@ Public Class frmControlPanel
         Dim lc_Currency As String
         Try
             lc_Currency = cboCurrency.Text
-            lc_Sql = "UPDATE SystemSettingsChild SET sscText1 = '" & Replace(lc_Currency, "'", "''") & "' WHERE sspID = " & 2
+            lc_Sql = "UPDATE SystemSettingsChild SET sscText1 = '" & Replace(lc_Currency, "'", "''") & "' WHERE sspID = " & SystemSettingPath.ApplicationCurrency
             clsDataStore.Access.UpdateStatement(lc_Sql)
             Currency = lc_Currency
             MsgBox("Currency Updated!", MsgBoxStyle.Information, "Xplore")
@@ -134,7 +134,7 @@ Public Class frmControlPanel
         Dim lc_sql As String
         Dim lc_BackupPath As String
         Try
-            lc_sql = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "''") & "  FROM SystemSettingsChild WHERE sspID = " & 3
+            lc_sql = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "''") & "  FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.BackupPath
             lc_BackupPath = clsDataStore.Access.GetSingleValue(lc_sql)
             txtBackupPath.Text = IIf(IsDBNull(lc_BackupPath), "", lc_BackupPath)
         Catch ex As Exception
@@ -186,7 +186,7 @@ Public Class frmControlPanel
             dr = mydatatable.NewRow()
             dr(0) = ChrW(Convert.ToInt16("20B1", 16))
             mydatatable.Rows.Add(dr)
-            lc_sql = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "''") & "  FROM SystemSettingsChild WHERE sspID = " & 2
+            lc_sql = "SELECT " & ClsFieldParser.FieldIsNull("sscText1", "''") & "  FROM SystemSettingsChild WHERE sspID = " & SystemSettingPath.ApplicationCurrency
             lc_Currency = clsDataStore.Access.GetSingleValue(lc_sql)
             foundrow = mydatatable.Select("CSymbol ='" & Replace(lc_Currency, "'", "''") & "'")
             If foundrow.Length <= 0 Then

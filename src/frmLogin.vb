@@ -31,9 +31,9 @@ Public Class frmLogin
             lblCompany.Text = ""
             txtLogin.Focus()
             Select Case lg_Edition
-                Case 1
+                Case enumEdition.Basic
                     Product_Edition = "Basic"
-                Case 2
+                Case enumEdition.Standard
                     Product_Edition = "Standard"
             End Select
             Select Case lg_LicenseType
@@ -173,7 +173,7 @@ Public Class frmLogin
             ls_Sql = "SELECT MAX(davID) AS MAXDavID FROM DataVersion"
             clsDataStore.Access.FillStatement((ls_Sql), ld_dt)
             If ld_dt.Rows.Count > 0 Then
-                If 1 = ld_dt.Rows(0).Item("MAXDavID") Then
+                If clg_DataVersion = ld_dt.Rows(0).Item("MAXDavID") Then
                     wf_IsValidDataVersion = True
                 Else
                     wf_IsValidDataVersion = False
@@ -275,7 +275,7 @@ Public Class frmLogin
             If log_SessionID = "" Then
             Else
                 ll_ReturnValue = MsgBox("Login Failed, possible cause" & vbNewLine & "- Your last session is still active" & vbNewLine & "- Last session was not terminated properly" & vbNewLine & "- Another User is logged in with the user id" & vbNewLine + vbNewLine + "Do you wish to terminate your login?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Xplore")
-                If ll_ReturnValue = 6 Then
+                If ll_ReturnValue = MsgBoxResult.Yes Then
                     wp_DeletesessionID()
                     MsgBox("Last session has been successfully terminated." & vbNewLine & "Please re-login.", MsgBoxStyle.Information, "Xplore")
                     End

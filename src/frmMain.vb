@@ -389,7 +389,7 @@ Public Class frmMain
             clsDataStore.Access.FillStatement_Temp(sMysql, myDt)
 
             If myDt.Rows.Count > 0 Then
-                If 1 = myDt.Rows(0)("MAXDavID") Then
+                If clg_DataVersion = myDt.Rows(0)("MAXDavID") Then
                     Return True
                 Else
                     Return False
