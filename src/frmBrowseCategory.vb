@@ -133,8 +133,8 @@ Public Class frmBrowseCategory
         Dim ls_SessionID As String
         Try
 
-            ls_SessionID = CStr(GetsessionID())
-            If CStr(ls_SessionID) <> gs_SessionID Then
+            ls_SessionID = GetsessionID()
+            If ls_SessionID <> gs_SessionID Then
                 MsgBox("Your session has been forcefully logged out by administrator." & vbCrLf & _
                   "Kindly contact administrator for more details", MsgBoxStyle.Critical, "Xplore")
                 wb_Exiting = True
@@ -713,13 +713,11 @@ Public Class frmBrowseCategory
     ''' </summary>
     Private Function wf_CheckProductCount(ByVal CatID As Long) As Long
         Dim ls_SQL As String
-        Dim ll_Count As Long = 0
         Dim ll_ProductCount As Long
         Try
             ' to check if product is available under selected category
-            ll_Count = CatID
             ls_SQL = " SELECT COUNT(1) " & _
-                     " FROM Product WHERE CatID=" & CStr(ll_Count) & _
+                     " FROM Product WHERE CatID=" & CatID & _
                      " and proIsActive=" & ClsValueParser.BooleanValue(True)
             ll_ProductCount = CLng(clsDataStore.Access.GetSingleValue(ls_SQL))
         Catch ex As Exception

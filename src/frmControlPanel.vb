@@ -234,7 +234,7 @@ Public Class frmControlPanel
     Private Sub wp_MkNotePadFile()
         '	function		: wp_MkNotePadFile()
         '	purpose         : creates the text file and delete the same
-        Dim objStreamReader As StreamWriter
+        Dim objStreamWriter As StreamWriter
         Try
             Dim BackupFiles As String
             Dim lc_BKDir As String
@@ -243,9 +243,9 @@ Public Class frmControlPanel
             If BackupFiles = "" Then
                 Exit Sub
             End If
-            objStreamReader = New StreamWriter(BackupFiles, True)
-            objStreamReader.WriteLine("Xplore Backup")
-            objStreamReader.Close()
+            objStreamWriter = New StreamWriter(BackupFiles, True)
+            objStreamWriter.WriteLine("Xplore Backup")
+            objStreamWriter.Close()
 
             wp_VerifyNotepadContent()
             IO.File.Delete(BackupFiles)
@@ -257,8 +257,6 @@ Public Class frmControlPanel
         '	function		:	wp_VerifyNotepadContent()
         '	purpose         : check whether the correct that is created by creating text file
         Dim objStreamReader As StreamReader
-        Dim lc_FileContent As String
-        lc_FileContent = ""
         Try
             Dim lc_BKDir As String
             lc_BKDir = txtBackupPath.Text & "\BkTemp\Xplore.txt"

@@ -30,7 +30,6 @@ Public Class frmProduct
 
     Private Function wf_Isvalid() As Boolean Implements IMaster.wf_Isvalid
         Dim lb_Allclear As Boolean
-        Dim sw_Message As String = ""
         Try
             lb_Allclear = True
             ' Each failing check moves focus, so focus ends on the last field that failed.
@@ -634,7 +633,6 @@ Public Class frmProduct
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim coll As Collection = New Collection
         Try
             ' Delete runs only for a loaded product.
             If lw_ProID > 0 Then
