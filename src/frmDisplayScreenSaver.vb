@@ -96,7 +96,7 @@ Public Class frmDisplayScreenSaver
         End Try
     End Sub
 
-    Private Sub tmrSS_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrDSS.Tick
+    Private Sub tmrDSS_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrDSS.Tick
         Try
             wp_ShowImages()
         Catch ex As Exception
