@@ -533,8 +533,6 @@ Public Class frmCategory
         '   Returns         :   Nil
         '   Date            :   08-March-2011
         '-----------------------------------------------------------------------
-        Dim lw_Choice As Collection
-        lw_Choice = New Collection
         Try
             ' Delete needs a loaded record; a cleared screen has ID 0.
             If lw_CatID > 0 Then

@@ -845,7 +845,7 @@ Public Class frmProduct
         End Try
     End Sub
 
-    Private Sub txtSCatName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSProName.KeyDown
+    Private Sub txtSProName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSProName.KeyDown
         If e.KeyCode = Keys.Return Then
             wp_Search()
         End If
