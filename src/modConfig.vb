@@ -425,8 +425,7 @@ End Module
 
 Public Class clsBakup
 
-    Dim gs_Bakcup As String
-    Dim gs_DMSPath As String
+    Dim gs_BackupPath As String
 
     ''' <summary>
     ''' The property grid edits this value through FilteredFileNameEditor instead of a plain text
@@ -435,12 +434,11 @@ Public Class clsBakup
     <Editor(GetType(FilteredFileNameEditor), GetType(System.Drawing.Design.UITypeEditor))> _
     Public Property Backup_Path() As String
         Get
-            ' The value is read from and written to gs_DMSPath.
-            Return gs_DMSPath
+            Return gs_BackupPath
         End Get
         Set(ByVal value As String)
 
-            gs_DMSPath = value
+            gs_BackupPath = value
         End Set
     End Property
 End Class
