@@ -7,7 +7,7 @@ Friend Module ObjectForm
     Public ObjFrmProduct As frmProduct
     Public ObjFrmScreenSaver As frmScreenSaver
     Public ObjFrmLogin As frmLogin
-    Public ObjFrmAboutAs As frmAboutUs
+    Public ObjFrmAboutUs As frmAboutUs
     Public ObjFrmBrwProduct As frmBrowseProduct
     Public ObjFrmBrwCategory As frmBrowseCategory
     Public gs_Dialog As String
